@@ -1,0 +1,74 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FClr
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Dim at class level makes these Private. They live as long as the form instance, so their
+    ''' values carry over from one event to the next until code resets them.
+    ''' </summary>
+    Dim tm As Integer
+    Dim c As Integer = 0
+    Dim c1 As Integer = 0
+    Dim k As Integer = 1
+
+    ''' <summary>
+    ''' WithEvents fields start as Nothing. Any code that reads a control or relies on its Handles
+    ''' clauses must run after this call.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' disposing is False when this runs from the finalizer, where other managed objects must
+        ' not be touched, so components is released only on an explicit Dispose. It stays Nothing
+        ' when no designer component needed a container.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' This must run even when there is nothing to dispose here, so the Form releases its own
+        ' window handle and controls.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents P18 As Windows.Forms.PictureBox
+    Friend WithEvents P17 As Windows.Forms.PictureBox
+    Friend WithEvents P16 As Windows.Forms.PictureBox
+    Friend WithEvents P15 As Windows.Forms.PictureBox
+    Friend WithEvents P14 As Windows.Forms.PictureBox
+    Friend WithEvents P13 As Windows.Forms.PictureBox
+    Friend WithEvents P1 As Windows.Forms.PictureBox
+    Friend WithEvents P2 As Windows.Forms.PictureBox
+    Friend WithEvents P3 As Windows.Forms.PictureBox
+    Friend WithEvents P4 As Windows.Forms.PictureBox
+    Friend WithEvents P5 As Windows.Forms.PictureBox
+    Friend WithEvents P6 As Windows.Forms.PictureBox
+    Friend WithEvents P7 As Windows.Forms.PictureBox
+    Friend WithEvents P8 As Windows.Forms.PictureBox
+    Friend WithEvents P9 As Windows.Forms.PictureBox
+    Friend WithEvents P10 As Windows.Forms.PictureBox
+    Friend WithEvents P11 As Windows.Forms.PictureBox
+    Friend WithEvents P12 As Windows.Forms.PictureBox
+    Friend WithEvents Label6 As Windows.Forms.Label
+    Friend WithEvents SplitContainer7 As Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer8 As Windows.Forms.SplitContainer
+    ''' <summary>
+    ''' A Windows.Forms.Timer raises Tick on the UI thread, so its handler can update controls
+    ''' directly. A slow handler freezes the form until it returns.
+    ''' </summary>
+    Friend WithEvents Timer1 As Windows.Forms.Timer
+    Friend WithEvents SplitContainer9 As Windows.Forms.SplitContainer
+    Friend WithEvents Label3 As Windows.Forms.Label
+    Friend WithEvents Qsn As Windows.Forms.Label
+    Friend WithEvents Label7 As Windows.Forms.Label
+    Friend WithEvents SplitContainer10 As Windows.Forms.SplitContainer
+    ''' <summary>
+    ''' Clicking a LinkLabel only raises LinkClicked. Nothing opens unless a handler acts on it.
+    ''' </summary>
+    Friend WithEvents LinkLabel1 As Windows.Forms.LinkLabel
+End Class

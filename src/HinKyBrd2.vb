@@ -1,0 +1,470 @@
+Partial Public Class HinKyBrd2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Every key handler follows the same steps: focus the question box on ScsOtrQ, then send the
+    ''' key's text as keystrokes. This inserts at the caret and replaces any selection, the same as
+    ''' typing on a physical keyboard.
+    ''' </summary>
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' Focus must be set before sending. SendKeys types into whatever control holds the
+            ' keyboard focus, and clicking this button has just given that focus to the button on
+            ' this form.
+            ScsOtrQ.RichTextBox1.Focus()
+            ' SendKeys reads + ^ % ~ ( ) { } [ ] as modifier and control codes, not literal
+            ' characters. A caption containing any of them must be escaped in braces, or it will
+            ' send a different keystroke.
+            SendKeys.Send(Button34.Text)
+        Catch ex As Exception
+            ' The error text alone is shown and the click is then abandoned, so a failed key types
+            ' nothing and the form stays open.
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
+            ' apply to this caption.
+            SendKeys.Send(Button36.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button38.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button40.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button42.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button44.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button46.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button35.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button37.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' This sends a fixed two-character sequence instead of the button caption. Changing
+            ' the caption in the designer does not change what gets typed.
+            SendKeys.Send("y‘")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
+            ' apply to this caption.
+            SendKeys.Send(Button39.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button78.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button78.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button43.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button74.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button68.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+
+    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button64.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button61.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button58.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button55.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button52.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button71.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' This sends a fixed two-character sequence instead of the button caption, so the
+            ' caption and the typed text are set independently.
+            SendKeys.Send("iz")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
+            ' apply to this caption.
+            SendKeys.Send(Button48.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button47.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button45.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button75.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button75.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button79.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' This key adds its caption directly instead of sending keystrokes. The caption always
+            ' goes at the very end, whatever the caret position or selection. Reassigning the
+            ' whole Text also rebuilds the box content as plain text, so any character formatting
+            ' already in it is lost.
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text + Button80.Text
+            ' Focus comes after the text change here because no keystrokes are sent. It only
+            ' returns the cursor to the question box so typing can continue there.
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Assigning Text moves the caret back to the start. Selecting a zero-length range at
+            ' the end puts the caret after the appended text, so keys typed next from the other
+            ' buttons continue from there.
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button86.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' This sends a fixed two-character sequence instead of the button caption, so the
+            ' caption and the typed text are set independently.
+            SendKeys.Send("nz")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button104.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
+            ' apply to this caption.
+            SendKeys.Send(Button113.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button122.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button122.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button131.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button82.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button89.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button98.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button107.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button116.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button125.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button125.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button135.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
+            ' apply to this caption.
+            SendKeys.Send(Button141.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button133.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button84.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button92.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+  
+    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button101.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button110.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button119.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
+            ' apply to this caption.
+            SendKeys.Send(Button119.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class Mdi
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimingOfEventsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuestionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents q12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents QuestionsToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents y13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YesOrNoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents YourDietyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemedyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Nme As System.Windows.Forms.Label
+    Friend WithEvents Mbl As System.Windows.Forms.Label
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FavouToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FavourableWeekToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FavorableMonthToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FavorableNumberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RelationshipToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RelationWithToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
