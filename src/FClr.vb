@@ -71,4 +71,7 @@ Partial Class FClr
     ''' Clicking a LinkLabel only raises LinkClicked. Nothing opens unless a handler acts on it.
     ''' </summary>
     Friend WithEvents LinkLabel1 As Windows.Forms.LinkLabel
+    ' PLACEHOLDER: the Favorable Number and Colors issue writes these.
+    Public Sub card(ByVal vlu As Integer)
+    End Sub
 End Class

@@ -79,4 +79,9 @@ Partial Public Class FNum
         ' the child controls.
         MyBase.Dispose(disposing)
     End Sub
+    ' PLACEHOLDER: the Favorable Number and Colors issue writes these.
+    Public Sub card(ByVal vlu As Integer)
+    End Sub
+    Public Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
 End Class

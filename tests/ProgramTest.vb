@@ -1,0 +1,78 @@
+Imports System.Reflection
+Imports Program = Remedies_By__Playing_Cards
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test starts with a fresh database, no forms and the data module's state cleared, and can
+''' answer the modal dialogs (MsgBox, ShowDialog) that the program opens.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected Sub New()
+        Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Reset()
+    End Sub
+
+    Private Shared Sub Reset()
+        Dim forms As Object = Program.My.MyProject.Forms
+        For Each p As PropertyInfo In forms.GetType().GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing)
+        Next
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        If Module1.MyReader IsNot Nothing Then Module1.MyReader.Close()
+        Module1.MyReader = Nothing
+        If Module1.database IsNot Nothing Then Module1.database.Connection.Close()
+        Module1.database = Nothing
+        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Remedies.db"))
+        Module1.qsnCountr = 0
+        Module1.ok = Nothing
+        Module1.FQ = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Runs action; each modal form that opens meanwhile is handed in turn to the next answer,
+    ''' posted to its own message loop so that the answer may open further dialogs.
+    ''' </summary>
+    Protected Shared Sub Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
+        Dim answered As New List(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f) AndAlso answered.Count < answers.Length Then
+                            answered.Add(f)
+                            f.BeginInvoke(answers(answered.Count - 1), f)
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Assert.Equal(answers.Length, answered.Count)
+    End Sub
+
+    ''' <summary>
+    ''' An answer to a MsgBox: checks its message and closes it with the given button.
+    ''' </summary>
+    Protected Shared Function Says(ByVal message As String, ByVal button As DialogResult) As Action(Of Form)
+        Return Sub(f)
+                   Assert.Equal(message, MessageText(f))
+                   f.DialogResult = button
+               End Sub
+    End Function
+
+    Protected Shared Function MessageText(ByVal f As Form) As String
+        Return f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    Protected Shared Function Scalar(ByVal sql As String) As Object
+        Return Module1.Db.Command(sql).ExecuteScalar()
+    End Function
+End Class
