@@ -21,20 +21,23 @@ Module Module1
         Return database
     End Function
 
-    Sub executereader(ByVal sql As String)
+    ''' <summary>
+    ''' The calls below take the values of the ? marks in sql, in order.
+    ''' </summary>
+    Sub executereader(ByVal sql As String, ByVal ParamArray values() As Object)
         If MyReader IsNot Nothing Then MyReader.Close()
-        MyReader = Db.Command(sql).ExecuteReader()
+        MyReader = Db.Command(sql, values).ExecuteReader()
     End Sub
 
-    Sub executenonquery(ByVal sql As String)
-        Db.Command(sql).ExecuteNonQuery()
+    Sub executenonquery(ByVal sql As String, ByVal ParamArray values() As Object)
+        Db.Command(sql, values).ExecuteNonQuery()
     End Sub
 
     ''' <summary>
     ''' The first column of the first row as a number; NULL reads as 0.
     ''' </summary>
-    Function execute_scalar(ByVal sql As String) As Integer
-        Dim value As Object = Db.Command(sql).ExecuteScalar()
+    Function execute_scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Dim value As Object = Db.Command(sql, values).ExecuteScalar()
         If value Is Nothing OrElse IsDBNull(value) Then Return 0
         Return CInt(value)
     End Function

@@ -17,8 +17,15 @@ Public Class AccessDatabase
         If absent Then Command(script).ExecuteNonQuery()
     End Sub
 
-    Public Function Command(ByVal sql As String) As SqliteCommand
-        Return New SqliteCommand(ToSqlite(sql), Connection)
+    ''' <summary>
+    ''' A command for sql, whose ? marks take the values in order.
+    ''' </summary>
+    Public Function Command(ByVal sql As String, ByVal ParamArray values() As Object) As SqliteCommand
+        Dim cmd As New SqliteCommand(ToSqlite(sql), Connection)
+        For Each value As Object In values
+            cmd.Parameters.Add(New SqliteParameter With {.Value = value})
+        Next
+        Return cmd
     End Function
 
     Public Shared Function ToSqlite(ByVal sql As String) As String
