@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports Program = Remedies_By__Playing_Cards
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -19,7 +18,7 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Private Shared Sub Reset()
-        Dim forms As Object = Program.My.MyProject.Forms
+        Dim forms As Object = MyProject.Forms
         For Each p As PropertyInfo In forms.GetType().GetProperties()
             If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing)
         Next
@@ -71,6 +70,22 @@ Public MustInherit Class ProgramTest
     Protected Shared Function MessageText(ByVal f As Form) As String
         Return f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
     End Function
+
+    ''' <summary>
+    ''' Starts the program and enters a client (name RAM, mobile 9876543210) in the client-details
+    ''' dialog in the given language, with Proceed.
+    ''' </summary>
+    Protected Shared Sub StartWithClient(Optional ByVal language As String = "English")
+        Answering(Sub() MyProject.Forms.Splsh.Show(),
+                  Sub(dialog)
+                      Dim details As UserInformation = dialog
+                      details.txtName.Text = "RAM"
+                      details.txtMbl.Text = "9876543210"
+                      details.ComboBox1.Text = language
+                      details.btnPcd.PerformClick()
+                  End Sub,
+                  Says("This Is A Demo Version, So Every Time You'll Get Same Results.", DialogResult.OK))
+    End Sub
 
     Protected Shared Function Scalar(ByVal sql As String) As Object
         Return Module1.Db.Command(sql).ExecuteScalar()

@@ -1,18 +1,16 @@
-Imports Program = Remedies_By__Playing_Cards
-
 Public Class StartTests
     Inherits ProgramTest
 
     <Fact>
     Public Sub StartShowsMainWindowWithClientDialog()
         Dim language As String = Nothing
-        Answering(Sub() Program.My.MyProject.Forms.Splsh.Show(),
+        Answering(Sub() MyProject.Forms.Splsh.Show(),
                   Sub(dialog)
                       Assert.IsType(Of UserInformation)(dialog)
                       language = CType(dialog, UserInformation).ComboBox1.Text
                       dialog.Close()
                   End Sub)
-        Dim main As Mdi = Program.My.MyProject.Forms.Mdi
+        Dim main As Mdi = MyProject.Forms.Mdi
         Assert.True(main.Visible)
         Assert.Equal("English", language)
         Assert.Equal(Scalar("Select count(*) from Rltnshp"), CLng(main.ToolStripComboBox1.Items.Count))
