@@ -57,7 +57,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button81.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button81.Text)
@@ -69,7 +69,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button85.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button85.Text)
@@ -81,7 +81,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button93.Text)
@@ -147,7 +147,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button88.Text)
@@ -158,7 +158,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button97.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button97.Text)
@@ -232,7 +232,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button90.Text)
@@ -267,7 +267,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button99.Text)
@@ -369,7 +369,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button83.Click
         Try
 
             ScsOtrQ.RichTextBox1.Focus()
@@ -382,7 +382,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button87.Text)
@@ -394,7 +394,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button96.Text)
@@ -481,7 +481,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button100.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             ' This is also a fixed sequence, independent of Button100.Text. The comma has no
@@ -495,7 +495,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button91.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button91.Text)

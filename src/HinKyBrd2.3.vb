@@ -3,7 +3,7 @@ Partial Public Class HinKyBrd2
 
     Friend WithEvents Button94 As System.Windows.Forms.Button
 
-    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button94.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Me.Button94.Text)

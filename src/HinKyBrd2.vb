@@ -50,7 +50,7 @@ Partial Public Class HinKyBrd2
     ''' key's text as keystrokes. This inserts at the caret and replaces any selection, the same as
     ''' typing on a physical keyboard.
     ''' </summary>
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         Try
             ' Focus must be set before sending. SendKeys types into whatever control holds the
             ' keyboard focus, and clicking this button has just given that focus to the button on
@@ -67,7 +67,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
@@ -123,7 +123,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button35.Text)
@@ -132,7 +132,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button37.Text)
@@ -236,7 +236,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button52.Text)
@@ -294,7 +294,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button79.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button79.Text)
@@ -303,7 +303,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button80.Click
         Try
             ' This key adds its caption directly instead of sending keystrokes. The caption always
             ' goes at the very end, whatever the caret position or selection. Reassigning the
@@ -322,7 +322,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button86.Text)
@@ -331,7 +331,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             ' This sends a fixed two-character sequence instead of the button caption, so the
@@ -380,7 +380,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button82.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button82.Text)
@@ -389,7 +389,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button89.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button89.Text)
@@ -398,7 +398,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button98.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button98.Text)
@@ -463,7 +463,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button84.Text)
@@ -472,7 +472,7 @@ Partial Public Class HinKyBrd2
         End Try
     End Sub
 
-    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
         Try
             ScsOtrQ.RichTextBox1.Focus()
             SendKeys.Send(Button92.Text)
@@ -506,6 +506,481 @@ Partial Public Class HinKyBrd2
             ' Same focus-then-send order as the other keys, and the same SendKeys escaping rules
             ' apply to this caption.
             SendKeys.Send(Button119.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub HinKyBrd2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ' Setting the maximum and minimum to the current size stops the user from resizing the
+            ' window.
+            Me.MaximumSize = Me.Size
+            Me.MinimumSize = Me.Size
+            ' Moves the window down by 181 pixels from where it opened.
+            Me.Location = New Point(Me.Location.X, Me.Location.Y + 181)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The keys below do what HinKyBrd's keys of the same caption do, into ScsOtrQ.RichTextBox1. A
+    ''' caption that SendKeys reads as a code (+ ^ % ~ ( ) { } [ ]) is appended to the text instead,
+    ''' and a caption with a leading space sends the bare character.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & "~"
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button2.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button3.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button5.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & Button6.Text
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & Button7.Text
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button8.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button9.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & Button10.Text
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & Button11.Text
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button12.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & Button13.Text.Trim()
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button14.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button15.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button16.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button17.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button18.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button19.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button20.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button21.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button22.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button23.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button24.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button25.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button26.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button27.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button28.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button29.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button30.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button31.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button32.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button33.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button49.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button50.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button51.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button53.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button54.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button56.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button57.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
+        Try
+            ScsOtrQ.RichTextBox1.Text = ScsOtrQ.RichTextBox1.Text & Button59.Text
+            ScsOtrQ.RichTextBox1.Focus()
+            ScsOtrQ.RichTextBox1.Select(ScsOtrQ.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button60.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button62.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button63.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button65.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button66.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button67.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button69.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button70.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button72.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
+        Try
+            ScsOtrQ.RichTextBox1.Focus()
+            SendKeys.Send(Button76.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -67,7 +67,7 @@ ag:
     ''' ScsOtrQ's Ok sets the text to "Other"; the text is cleared after the answer, so each question
     ''' from ScsOtrQ changes it again.
     ''' </summary>
-    Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "Other" Then
             Button3_Click(sender, e)
             ComboBox1.SelectedIndex = -1
