@@ -56,13 +56,15 @@ Public Class ClientTests
 
     <Fact>
     Public Sub NameIsUpperCasedAsTyped()
+        Dim typed As String = Nothing
         Answering(Sub() MyProject.Forms.Splsh.Show(),
                   Sub(dialog)
                       Dim details As UserInformation = dialog
                       Typing(details.txtName, "ram Das")
-                      Assert.Equal("RAM DAS", details.txtName.Text)
+                      typed = details.txtName.Text
                       details.Button1.PerformClick()
                   End Sub)
+        Assert.Equal("RAM DAS", typed)
         Assert.Empty(Application.OpenForms.OfType(Of UserInformation)())
     End Sub
 
@@ -71,6 +73,7 @@ Public Class ClientTests
     <InlineData("btnPcd")>
     <InlineData("BtnSve")>
     Public Sub MobileNumberIsRefused(ByVal button As String)
+        Dim stayed As Boolean
         Answering(Sub() MyProject.Forms.Splsh.Show(),
                   Sub(dialog)
                       Dim details As UserInformation = dialog
@@ -82,12 +85,13 @@ Public Class ClientTests
                       press.PerformClick()
                       details.txtMbl.Text = "98765"
                       press.PerformClick()
-                      Assert.True(details.Visible)
+                      stayed = details.Visible
                       details.Button1.PerformClick()
                   End Sub,
                   Says("        Mobile No. Must Be Required !", DialogResult.OK),
                   Says("        Mobile No. Is Not Valid !", DialogResult.OK),
                   Says("        Do You Want To Proceed?", DialogResult.No))
+        Assert.True(stayed)
         Assert.Equal("", MyProject.Forms.Mdi.Label2.Text)
         Assert.Equal(0L, Scalar("Select count(*) from UsrInfo"))
     End Sub
@@ -104,23 +108,28 @@ Public Class ClientTests
 
     <Fact>
     Public Sub SaveStoresNewClientThenUpdatesIt()
+        Dim cleared As String = Nothing, first As Object = Nothing, serial As Object = Nothing, stayed As Boolean
         Answering(Sub() MyProject.Forms.Splsh.Show(),
                   Sub(dialog)
                       Dim details As UserInformation = dialog
                       details.txtName.Text = "RAM"
                       details.txtMbl.Text = "09876543210"
                       details.BtnSve.PerformClick()
-                      Assert.Equal("", details.txtMbl.Text)
-                      Assert.Equal("1 - RAM", Scalar("Select Nme from UsrInfo"))
-                      Assert.Equal(2L, Scalar("Select V from BNme where Id=1"))
+                      cleared = details.txtMbl.Text
+                      first = Scalar("Select Nme from UsrInfo")
+                      serial = Scalar("Select V from BNme where Id=1")
                       details.txtName.Text = "RAMA"
                       details.txtMbl.Text = "09876543210"
                       details.BtnSve.PerformClick()
-                      Assert.True(details.Visible)
+                      stayed = details.Visible
                       details.Button1.PerformClick()
                   End Sub,
                   Says("            Successfully Saved.", DialogResult.OK),
                   Says("          Successfully Updated.", DialogResult.OK))
+        Assert.Equal("", cleared)
+        Assert.Equal("1 - RAM", first)
+        Assert.Equal(2L, serial)
+        Assert.True(stayed)
         Assert.Equal(1L, Scalar("Select count(*) from UsrInfo"))
         Assert.Equal("2 - RAMA", Scalar("Select Nme from UsrInfo where MblNo='09876543210'"))
         Assert.Equal("RAMA", Scalar("Select Name from UsrInfo"))
