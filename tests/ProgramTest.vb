@@ -41,19 +41,34 @@ Public MustInherit Class ProgramTest
     ''' </summary>
     Protected Shared Sub Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
         Dim answered As New List(Of Form)
+        Dim failure As Exception = Nothing
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f) AndAlso answered.Count < answers.Length Then
-                            answered.Add(f)
-                            f.BeginInvoke(answers(answered.Count - 1), f)
+                        If Not f.Modal OrElse Not f.Visible OrElse answered.Contains(f) Then Continue For
+                        answered.Add(f)
+                        If answered.Count > answers.Length OrElse failure IsNot Nothing Then
+                            ' A dialog nobody expected is closed, so the test fails instead of hanging.
+                            If failure Is Nothing Then failure = New InvalidOperationException("Unexpected dialog: " & If(MessageText(f), f.Name))
+                            f.DialogResult = DialogResult.Cancel
+                            Continue For
                         End If
+                        Dim answer As Action(Of Form) = answers(answered.Count - 1)
+                        f.BeginInvoke(Sub()
+                                          Try
+                                              answer(f)
+                                          Catch ex As Exception
+                                              failure = ex
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Try
+                                      End Sub)
                     Next
                 End Sub
             timer.Start()
             action()
         End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Assert.Equal(answers.Length, answered.Count)
     End Sub
 
@@ -68,7 +83,8 @@ Public MustInherit Class ProgramTest
     End Function
 
     Protected Shared Function MessageText(ByVal f As Form) As String
-        Return f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+        Dim field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return If(field Is Nothing, Nothing, field.GetValue(f))
     End Function
 
     ''' <summary>
