@@ -283,7 +283,7 @@ Partial Public Class FClr
             If fst_s <> "" Then
 
                 If Mdi.Eng.Checked = True Then
-                    RichTextBox1.Text = fst_s & " Is Favoravle "
+                    RichTextBox1.Text = fst_s & " Is Favorable "
                 Else
 
                     RichTextBox1.Text = fst_s & " ’kqÒ gS "
@@ -296,7 +296,7 @@ Partial Public Class FClr
 
                 If Mdi.Eng.Checked = True Then
 
-                    RichTextBox1.Text = "Combination Of " & scnd_s & " Is Favoravle "
+                    RichTextBox1.Text = "Combination Of " & scnd_s & " Is Favorable "
                 Else
                     RichTextBox1.Text = scnd_s & " dk la;¨x ’kqÒ gSA "
                 End If
@@ -307,7 +307,7 @@ Partial Public Class FClr
 
 
                 If Mdi.Eng.Checked = True Then
-                    RichTextBox1.Text = fst_s & " And Combination Of " & scnd_s & " Is Favoravle "
+                    RichTextBox1.Text = fst_s & " And Combination Of " & scnd_s & " Is Favorable "
                 Else
 
                     RichTextBox1.Text = fst_s & "] vkSj ¼ " & scnd_s & " ½ dk la;¨x ’kqÒ gSA "
@@ -579,7 +579,7 @@ Partial Public Class FClr
                 If fst_s <> "" Then
 
                     If Mdi.Eng.Checked = True Then
-                        RichTextBox1.Text = ntst & "And " & fst_s & " Is Un-Favoravle For You."
+                        RichTextBox1.Text = ntst & "And " & fst_s & " Is Un-Favorable For You."
                     Else
 
                         RichTextBox1.Text = ntst & "vkSj " & fst_s & " v’kqÒ gSA "
@@ -587,7 +587,7 @@ Partial Public Class FClr
                 End If
                 If scnd_s <> "" And xQ > 1 Then
                     If Mdi.Eng.Checked = True Then
-                        RichTextBox1.Text = ntst & "And Combination Of " & scnd_s & " Is Un-Favoravle For You."
+                        RichTextBox1.Text = ntst & "And Combination Of " & scnd_s & " Is Un-Favorable For You."
 
                     Else
                         RichTextBox1.Text = ntst & " vkSj " & scnd_s & " dk la;¨x v’kqÒ gSA"
@@ -596,7 +596,7 @@ Partial Public Class FClr
                 End If
                 If scnd_s <> "" And fst_s <> "" And xQ > 1 Then
                     If Mdi.Eng.Checked = True Then
-                        RichTextBox1.Text = ntst & "And " & fst_s & " And Combination Of " & scnd_s & " Is Un-Favoravle For You."
+                        RichTextBox1.Text = ntst & "And " & fst_s & " And Combination Of " & scnd_s & " Is Un-Favorable For You."
 
                     Else
 

@@ -136,6 +136,10 @@ Partial Public Class FNum
 
             End If
 
+            ' Timer1_Tick alternates these two cards.
+            c = Card1
+            c1 = Card2
+
             ' When both cards share a vlu, only the favorable number of the low card is reported.
             ' This includes the case where neither lookup found a row and both are 0.
             If Not T1 = T2 Then
@@ -368,9 +372,8 @@ Partial Public Class FNum
                                 Panel2.Visible = True
                             End If
 
-                        End If
-
-                        ' Here the parity of M2's Id in Crd2 chooses between T1 and T1 + 9.
+                        ' Only the other ties come here, as the three pairs have their race number
+                        ' already. The parity of M2's Id in Crd2 chooses between T1 and T1 + 9.
                         executereader("Select * from Crd2 where Card=" & M2 & "")
                         If MyReader.Read() Then
                             If MyReader.Item("Id") Mod 2 = 0 Then
@@ -391,6 +394,7 @@ Partial Public Class FNum
 
                             End If
 
+                        End If
                         End If
 
                     Else
