@@ -82,8 +82,13 @@ Public Class FavorableTests
         Assert.Equal(answer, screen.RichTextBox1.Text)
         Assert.True(screen.RichTextBox1.Visible)
         Assert.Equal("1 Time", screen.Label1.Text)
-        Assert.True(screen.Timer1.Enabled)
-        Assert.Contains(screen.Panel2.Controls(0), {screen.P30, screen.P38})
+        Dim shown As New HashSet(Of Control)
+        Dim till As Date = Now.AddSeconds(1.5)
+        Do While Now < till
+            Application.DoEvents()
+            shown.Add(screen.Panel2.Controls(0))
+        Loop
+        Assert.Equal(New HashSet(Of Control) From {screen.P30, screen.P38}, shown)
         AssertPrnt("Favorable Numbers :", answer)
     End Sub
 
