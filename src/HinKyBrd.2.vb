@@ -237,6 +237,168 @@ Partial Public Class HinKyBrd
         End Try
     End Sub
 
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button49.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button50.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button51.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button53.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button54.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button56.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button57.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
+        Try
+            OtrQsn.RichTextBox1.Text = OtrQsn.RichTextBox1.Text & Button59.Text
+            OtrQsn.RichTextBox1.Focus()
+            OtrQsn.RichTextBox1.Select(OtrQsn.RichTextBox1.Text.Length, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button60.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button62.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button63.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button65.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button66.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button67.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button69.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button70.Text.Trim())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button72.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
+        Try
+            OtrQsn.RichTextBox1.Focus()
+            SendKeys.Send(Button76.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
     Private Sub Button75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button75.Click
         Try
             OtrQsn.RichTextBox1.Focus()
