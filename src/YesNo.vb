@@ -56,15 +56,15 @@ ag:
         End Try
     End Sub
     ''' <summary>
-    ''' Mdi's y1..y12 set ComboBox1.Text to their question, and OtrQsn's Ok sets it to "Other".
+    ''' Mdi's y1..y12 select their question in ComboBox1 by its Text, and OtrQsn's Ok selects "Other".
     ''' </summary>
-    Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Try
-            If ComboBox1.Text <> "" Then
+            If ComboBox1.SelectedIndex <> -1 Then
                 Button3_Click(sender, e)
-                ' Every typed question arrives as "Other", so the text is emptied for the next
-                ' typed question to change it again.
-                If ComboBox1.Text = "Other" Then ComboBox1.Text = ""
+                ' Every typed question selects "Other", so the selection is cleared for the next
+                ' typed question to select it again.
+                If ComboBox1.Text = "Other" Then ComboBox1.SelectedIndex = -1
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
