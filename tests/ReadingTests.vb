@@ -67,12 +67,14 @@ Public Class ReadingTests
     End Sub
 
     ''' <summary>
-    ''' Runs a Favorable Day reading with Cards row id holding card; the lowest card is 1 (Jack of
-    ''' Hearts, strength 11).
+    ''' Runs a Favorable Day reading after putting the given cards in Cards rows 1 to 13, whose
+    ''' lowest card is 1 (Jack of Hearts, strength 11) and highest 13 (10 of Hearts, 10).
     ''' </summary>
-    Private Shared Function FavorableDay(ByVal id As Integer, ByVal card As Integer) As FDays
+    Private Shared Function FavorableDay(ByVal ParamArray idAndCard() As Integer) As FDays
         StartWithClient()
-        Module1.executenonquery("Update Cards set Card=? where Id=?", card, id)
+        For i As Integer = 0 To idAndCard.Length - 1 Step 2
+            Module1.executenonquery("Update Cards set Card=? where Id=?", idAndCard(i + 1), idAndCard(i))
+        Next
         MyProject.Forms.Mdi.FavouToolStripMenuItem.PerformClick()
         MyProject.Forms.FDays.Button1_Click(Nothing, EventArgs.Empty)
         Return MyProject.Forms.FDays
@@ -80,8 +82,7 @@ Public Class ReadingTests
 
     <Fact>
     Public Sub FavorableDayShowsTheStrongerOfTheLowestAndHighestCard()
-        ' Rows 1 to 13 hold Jack of Hearts (11) to 10 of Hearts (10): the lowest is stronger.
-        Dim screen As FDays = FavorableDay(13, 13)
+        Dim screen As FDays = FavorableDay()
         Assert.Equal("Thursday", screen.RichTextBox1.Text)
         Assert.Equal("P1", Shown(screen.Panel2))
         Assert.Equal("1|Favorable Day Of The Week :|English|Thursday|RAM|9876543210", PrntRows())
