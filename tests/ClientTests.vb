@@ -48,7 +48,7 @@ Public Class ClientTests
         Assert.Equal("9876543210", main.Mbl.Text)
         Assert.Equal("RAM", main.Nme.Text)
         Assert.Equal(New Date(1900, 1, 1), main.txtd.Value.Date)
-        Assert.Equal("01/01/1900", main.Label11.Text)
+        Assert.Equal(New Date(1900, 1, 1).ToShortDateString(), main.Label11.Text)
         Assert.Same(main, MyProject.Forms.sfl.MdiParent)
         Assert.Empty(Application.OpenForms.OfType(Of UserInformation)())
         Assert.Equal(0L, Scalar("Select count(*) from UsrInfo"))

@@ -84,7 +84,7 @@ Public Class OpenSaveTests
                       CType(dialog, UserInformation).Button1.PerformClick()
                   End Sub,
                   Says("            Successfully Saved.", DialogResult.OK))
-        Scalar("Insert into UsrInfo(Name,Nme,MblNo,DOB,DOE) values('RAM','9 - RAM','9876543210','01/01/1900','01/01/2000')")
+        Scalar("Insert into UsrInfo(Name,Nme,MblNo,DOB,DOE) values('RAM','9 - RAM','9876543210','01/01/1900','" & New Date(2000, 1, 1).ToShortDateString() & "')")
         MyProject.Forms.Mdi.OpenToolStripMenuItem.PerformClick()
         Dim open As OpenUserInformation = MyProject.Forms.OpenUserInformation
         Assert.Equal({"1 - SITA", "9 - RAM"}, open.txtName.Items.Cast(Of String)())
