@@ -1,9 +1,11 @@
-' PLACEHOLDER: its own issue writes this form.
+''' <summary>
+''' Timing Of Events: the screen of the hidden "Timing Of Events" menu item. It has only the deck of
+''' sfl, and PPisces_Click, which Mdi runs on it, shuffles the deck as sfl does.
+''' </summary>
 Public Class TimingOfEvents
-    Inherits System.Windows.Forms.Form
-    Friend WithEvents Label4 As New System.Windows.Forms.Label
-    Friend WithEvents Label5 As New System.Windows.Forms.Label
-    Friend WithEvents Panel1 As New System.Windows.Forms.Panel
+    Inherits sfl
+
     Public Sub PPisces_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Button1_Click(sender, e)
     End Sub
 End Class
