@@ -367,6 +367,7 @@ Partial Class Rltn
         'ComboBox1
         '
         Me.ComboBox1.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(605, 14)
         Me.ComboBox1.Name = "ComboBox1"

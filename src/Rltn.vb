@@ -45,12 +45,12 @@ Public Class Rltn
         End Try
     End Sub
     ''' <summary>
-    ''' Mdi's Relation With menu, or OtrQsn for the specific person, puts the relation in ComboBox1.
+    ''' Mdi's Relation With menu, or OtrQsn for the specific person, selects the relation in ComboBox1.
     ''' Its reading comes from the Cards row whose Id is the relation's ID, a fixed demo result.
     ''' </summary>
-    Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Try
-            If ComboBox1.Text = "" Then Exit Sub
+            If ComboBox1.SelectedIndex = -1 Then Exit Sub
             If Mdi.Eng.Checked = True Then
                 executenonquery("Update Rltnshp set Stts=? where RltnWth=?", True, ComboBox1.Text)
                 executereader("Select * from CardValue where CardNo=?", execute_scalar("Select Card from Cards where Id=?", execute_scalar("Select ID from Rltnshp where RltnWth=?", ComboBox1.Text)))
@@ -78,8 +78,8 @@ Public Class Rltn
             executenonquery("Delete * from Prnt where Qsn=?", Qsn.Text)
             executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, Mxc + 1)
             qsnCountr += 1
-            ' Emptied after each reading, so choosing the same relation again reads it again.
-            ComboBox1.Text = ""
+            ' Unselected after each reading, so choosing the same relation again reads it again.
+            ComboBox1.SelectedIndex = -1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

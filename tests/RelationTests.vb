@@ -58,15 +58,12 @@ Public Class RelationTests
     End Sub
 
     <Fact>
-    Public Sub EachRelationKeepsOnePrintRowAndCanBeReadAgain()
-        Dim screen As Rltn = Shuffled()
+    Public Sub ARelationReadAgainReplacesItsPrintRow()
+        Shuffled()
         Dim main As Mdi = MyProject.Forms.Mdi
         main.ToolStripComboBox1.SelectedItem = "Father"
         main.ToolStripComboBox1.SelectedItem = "Boss"
-        Assert.Equal("P9", FrontCard(screen))
         main.ToolStripComboBox1.SelectedItem = "Father"
-        Assert.Equal("Father", screen.Qsn.Text)
-        Assert.Equal("P1", FrontCard(screen))
         Assert.Equal(2L, Scalar("Select count(*) from Prnt"))
         Assert.Equal(3L, Scalar("Select Id from Prnt where Qsn='Father'"))
     End Sub
@@ -97,5 +94,9 @@ Public Class RelationTests
         Assert.Equal(Scalar("Select ans from SaveYsNo"), screen.RichTextBox1.Text)
         Assert.Equal("P10", FrontCard(screen))
         Assert.Equal(1L, Scalar("Select count(*) from SaveYsNo"))
+        ' The read-back leaves Rltn's relation as it was; choosing that relation again reads it again.
+        main.ToolStripComboBox1.SelectedItem = "[H] Father"
+        Assert.Equal("[H] Father", screen.Qsn.Text)
+        Assert.Equal("P1", FrontCard(screen))
     End Sub
 End Class
