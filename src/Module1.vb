@@ -15,7 +15,7 @@ Module Module1
     Function Db() As AccessDatabase
         If database Is Nothing Then
             Using script As New IO.StreamReader(GetType(Module1).Assembly.GetManifestResourceStream("Database.sql"))
-                database = New AccessDatabase(IO.Path.Combine(Application.StartupPath, "Remedies.db"), script.ReadToEnd())
+                database = New AccessDatabase(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Module1).Assembly.Location), "Remedies.db"), script.ReadToEnd())
             End Using
         End If
         Return database

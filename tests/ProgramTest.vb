@@ -29,7 +29,7 @@ Public MustInherit Class ProgramTest
         Module1.MyReader = Nothing
         If Module1.database IsNot Nothing Then Module1.database.Connection.Close()
         Module1.database = Nothing
-        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Remedies.db"))
+        IO.File.Delete(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Module1).Assembly.Location), "Remedies.db"))
         Module1.qsnCountr = 0
         Module1.ok = Nothing
         Module1.FQ = Nothing
