@@ -185,14 +185,8 @@ Public Class FWk
 
             UserInformation.Close()
 
-            ' The sign of the birth date, brought to front, is the deck the user clicks. A day
-            ' above its month's cutoff belongs to the next sign: January 20 gives Aquarius,
-            ' January 19 Capricorn.
-            Dim cut() As Integer = {19, 18, 20, 20, 20, 20, 20, 21, 22, 22, 22, 20}
-            Dim sgn() As PictureBox = {PCapricorn, PAquarius, PPisces, PAries, PTaurus, PGemini, PCancer, PLeo, PVirgo, PLibra, PScorpio, PSagittarius}
-            Dim m As Integer = Mdi.txtd.Value.Month - 1
-            If Mdi.txtd.Value.Day > cut(m) Then m = (m + 1) Mod 12
-            sgn(m).BringToFront()
+            ' The sign of the birth date, brought to front, is the deck the user clicks.
+            ShowSunSign(Me, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -222,7 +216,7 @@ Public Class FWk
     ''' </summary>
     Public Sub card(ByVal vlu As Integer)
         Try
-            If vlu >= 14 And vlu <= 26 Then Panel2.Controls("P" & vlu).BringToFront()
+            Deck.ShowCard(Me, vlu)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
