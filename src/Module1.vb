@@ -51,11 +51,7 @@ Module Module1
     End Sub
 
     Sub entry_toolcombo(ByVal sql As String, ByVal combo As ToolStripComboBox)
-        Using reader = Db.Command(sql).ExecuteReader()
-            While reader.Read
-                combo.Items.Add(reader(0).ToString())
-            End While
-        End Using
+        entry_combo(sql, combo.ComboBox)
     End Sub
 
     ''' <summary>
