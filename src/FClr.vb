@@ -71,7 +71,59 @@ Partial Class FClr
     ''' Clicking a LinkLabel only raises LinkClicked. Nothing opens unless a handler acts on it.
     ''' </summary>
     Friend WithEvents LinkLabel1 As Windows.Forms.LinkLabel
-    ' PLACEHOLDER: the Favorable Number and Colors issue writes these.
+
+    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            If Mdi.Label9.Text = "0" Then
+                Label5.Visible = True
+                Label4.Visible = True
+            Else
+                Label5.Text = "Please Wait..."
+                Label4.Visible = False
+            End If
+
+            ' Fits the form inside the Mdi window with 80 pixels of height and 40 of width to
+            ' spare.
+            Me.Height = Mdi.Size.Height - 80
+            Me.Width = Mdi.Size.Width - 40
+
+            If Mdi.Eng.Checked = True Then
+                Qsn.Font = New Font("Nina", 9.75, FontStyle.Bold)
+                RichTextBox1.Font = New Font("Arial", 12.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            Else
+                ' The question keeps its designer caption and font, as no Hindi caption exists for
+                ' it; only the answer is drawn with the FS Hindi font.
+                RichTextBox1.Font = New Font("FS Hindi", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            End If
+            Mbl.Text = Mdi.Label3.Text
+            Label4.BringToFront()
+
+            UserInformation.Close()
+
+            ShowSunSign(Me, Sign)
+
+            Label4.Text = "Click On The Deck To Shuffle"
+            ' Re-enables the deck, which Button1_Click disables after an answer.
+            Panel1.Enabled = True
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub PPisces_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PAries.MouseHover, PTaurus.MouseHover, PGemini.MouseHover, PCancer.MouseHover, PLeo.MouseHover, PVirgo.MouseHover, PLibra.MouseHover, PScorpio.MouseHover, PSagittarius.MouseHover, PCapricorn.MouseHover, PAquarius.MouseHover, PPisces.MouseHover
+        Panel1.Cursor = Cursors.Hand
+    End Sub
+
+    ''' <summary>
+    ''' Brings picture box Pn to front for card number n; numbers outside 1 to 52 change nothing.
+    ''' The image each box holds is set in the designer.
+    ''' </summary>
     Public Sub card(ByVal vlu As Integer)
+        ShowCard(Me, vlu)
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        ' Reuses the CardShuffle handler so both screens leave the same way.
+        CardShuffle.LinkLabel1_LinkClicked(sender, e)
     End Sub
 End Class
