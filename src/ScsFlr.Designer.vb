@@ -23,7 +23,6 @@ Partial Class ScsFlr
         Me.Button1 = New System.Windows.Forms.Button()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.Button3 = New System.Windows.Forms.Button()
-        Me.Sign = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.PPisces = New System.Windows.Forms.PictureBox()
         Me.PTaurus = New System.Windows.Forms.PictureBox()
@@ -234,17 +233,6 @@ Partial Class ScsFlr
         Me.Button3.Text = "Show Card"
         Me.Button3.UseVisualStyleBackColor = False
         Me.Button3.Visible = False
-        '
-        'Sign
-        '
-        Me.Sign.AutoSize = True
-        Me.Sign.BackColor = System.Drawing.Color.PaleGoldenrod
-        Me.Sign.Location = New System.Drawing.Point(59, 9)
-        Me.Sign.Name = "Sign"
-        Me.Sign.Size = New System.Drawing.Size(64, 13)
-        Me.Sign.TabIndex = 7
-        Me.Sign.Text = "Zodiac Sign"
-        Me.Sign.Visible = False
         '
         'Panel1
         '
@@ -502,7 +490,6 @@ Partial Class ScsFlr
         'SplitContainer6.Panel2
         '
         Me.SplitContainer6.Panel2.BackColor = System.Drawing.Color.PaleGoldenrod
-        Me.SplitContainer6.Panel2.Controls.Add(Me.Sign)
         Me.SplitContainer6.Panel2.Controls.Add(Me.Label4)
         Me.SplitContainer6.Panel2.Controls.Add(Me.Label5)
         Me.SplitContainer6.Size = New System.Drawing.Size(153, 45)
@@ -1517,7 +1504,6 @@ Partial Class ScsFlr
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents PAries As System.Windows.Forms.PictureBox
-    Friend WithEvents Sign As System.Windows.Forms.Label
     Friend WithEvents PTaurus As System.Windows.Forms.PictureBox
     Friend WithEvents PGemini As System.Windows.Forms.PictureBox
     Friend WithEvents PCancer As System.Windows.Forms.PictureBox

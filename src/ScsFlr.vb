@@ -1,14 +1,14 @@
 ''' <summary>
 ''' Success or failure: after the shuffle, each question typed in ScsOtrQ is answered with a card
-''' and its Scs text. Mdi.Label9 holds the deck state: "0" before the first shuffle, "1" after it.
+''' and its Scs text.
 ''' </summary>
 Public Class ScsFlr
     ''' <summary>
-    ''' Clicking any sign picture works the same as Button1.
+    ''' Clicking any sign picture works the same as Button1. The first click shuffles once per
+    ''' client (Mdi.Label9); the reveal then offers Mdi's Questions menu.
     ''' </summary>
     Public Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, PScorpio.Click, PSagittarius.Click, PPisces.Click, PCapricorn.Click, PAries.Click, PAquarius.Click, PTaurus.Click, PLibra.Click, PGemini.Click, PCancer.Click, PLeo.Click, PVirgo.Click
         Try
-            ' Label9 holds the shuffle state. While it is "0" the deck has not been shuffled.
             If Mdi.Label9.Text = "0" Then
                 Label5.Visible = True
                 Label4.Visible = True
@@ -16,39 +16,25 @@ Public Class ScsFlr
                 Label5.Text = "Please Wait..."
                 Label4.Visible = False
             End If
-            ' The shuffle loop runs on the UI thread, so this repaint is what makes the label
-            ' changes above appear before the loop starts.
             Refresh()
-            Button3.Enabled = True
-            RichTextBox1.Text = "" : ComboBox1.Visible = False : Label5.BringToFront() : RichTextBox1.Visible = False
+            RichTextBox1.Text = "" : Label5.BringToFront() : RichTextBox1.Visible = False
             Refresh()
-            Dim a(0 To 52) As Integer : Dim b, c, d As Integer : d = 0 : c = 1
+            Dim a(0 To 52) As Integer : Dim b, d As Integer : d = 0
             If Not Mdi.Label9.Text = "1" Then
                 Do Until d = 52
                     d += 1 : Randomize()
                     If d Mod 5 = 0 Then
-                        ' Moving up 10 and then down 10 leaves Panel1 where it started. Only the
-                        ' redraws in between show the deck shaking, every fifth draw.
                         Panel1.Location = New Point(Panel1.Location.X, Panel1.Location.Y - 10)
                         Panel1.Location = New Point(Panel1.Location.X, Panel1.Location.Y)
                         Panel1.Location = New Point(Panel1.Location.X, Panel1.Location.Y + 10)
                     End If
-                    ' At the last draw d is 52, and 1.9 * 52 = 98.8, which converts to 99. The
-                    ' value therefore stays below a ProgressBar's default Maximum of 100.
                     ProgressBar1.Value = (1.9 * d)
 ag:
-                    ' Rnd returns a value from 0 up to but not including 1, so b is always 1 to
-                    ' 52. a(0) is never written.
-                    Dim i As Integer = 1 : b = CInt(Int(Rnd() * 52) + 1)
-                    ' The array starts at all zeros and b is never 0, so a(b) = b only when b was
-                    ' already drawn. The GoTo redraws until the value is new, which gives 52
-                    ' distinct values in 52 passes.
+                    b = CInt(Int(Rnd() * 52) + 1)
                     If a(b) = b Then GoTo ag
-                    a(b) = b : c += 1
+                    a(b) = b
                 Loop
-                ' Setting the flag before the recursive call sends the second call into the Else
-                ' branch. The recursion is therefore one level deep, and the reveal runs once
-                ' after the shuffle.
+                ' The flag is set before the recursive call, so the second call reveals.
                 Mdi.Label9.Text = "1"
                 Button1_Click(sender, e)
             Else
@@ -64,8 +50,8 @@ ag:
         End Try
     End Sub
     ''' <summary>
-    ''' ScsOtrQ's Ok sets the text to "Other"; the text is cleared after the answer, so each question
-    ''' from ScsOtrQ changes it again.
+    ''' ScsOtrQ's Ok selects "Other"; the selection is cleared after the answer, so each question
+    ''' from ScsOtrQ selects it again.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "Other" Then
@@ -80,22 +66,17 @@ ag:
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             Qsn.Text = ScsOtrQ.Question
-            If qsnCountr < 1 Then
-                Call executereader("Select * From Cards where Id=?", 16)
+            Dim Id As Integer = 29
+            If qsnCountr < 1 Then Id = 16
+            If Mdi.Eng.Checked = True Then
+                executereader("Select * from CardValue where CardNo=(Select Card from Cards where Id=?)", Id)
             Else
-                Call executereader("Select * From Cards where Id=?", 29)
+                executereader("Select * from CardValueH where CardNo=(Select Card from Cards where Id=?)", Id)
             End If
             If MyReader.Read = True Then
-                If Mdi.Eng.Checked = True Then
-                    Call executereader("Select * from CardValue where CardNo=?", MyReader.Item("Card"))
-                Else
-                    Call executereader("Select * from CardValueH where CardNo=?", MyReader.Item("Card"))
-                End If
-                If MyReader.Read = True Then
-                    card(MyReader.Item("CardNo"))
-                    RichTextBox1.Text = MyReader.Item("Scs")
-                    Panel2.Visible = True
-                End If
+                ShowCard(Me, MyReader.Item("CardNo"))
+                RichTextBox1.Text = MyReader.Item("Scs")
+                Panel2.Visible = True
             End If
             ' One Prnt row per question: a repeated question replaces its row, and the new Id
             ' follows the old maximum.
@@ -129,108 +110,7 @@ ag:
             End If
             Label4.BringToFront()
             UserInformation.Close()
-            ' Month and Day are compared with strings that convert to numbers, so the comparisons
-            ' are numeric. Each day in these tests is the last day of the earlier sign. For
-            ' example, 19 January gives Capricorn and 20 January gives Aquarius.
-            If Mdi.txtd.Value.Month = "1" Then
-                If Mdi.txtd.Value.Day > "19" Then
-                    Sign.Text = "Aquarius"
-                    ' All twelve sign pictures fill Panel1 on top of each other. Bringing one to
-                    ' the front is what shows that sign.
-                    PAquarius.BringToFront()
-                Else
-                    Sign.Text = "Capricorn"
-                    PCapricorn.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "2" Then
-                If Mdi.txtd.Value.Day > "18" Then
-                    Sign.Text = "pisces"
-                    PPisces.BringToFront()
-                Else
-                    PAquarius.BringToFront()
-                    Sign.Text = "Aquarius"
-                End If
-            ElseIf Mdi.txtd.Value.Month = "3" Then
-                If Mdi.txtd.Value.Day > "20" Then
-                    PAries.BringToFront()
-                    Sign.Text = "Aries"
-                Else
-                    PPisces.BringToFront()
-                    Sign.Text = "pisces"
-                End If
-            ElseIf Mdi.txtd.Value.Month = "4" Then
-                If Mdi.txtd.Value.Day > "20" Then
-                    PTaurus.BringToFront()
-                    Sign.Text = "Taurus"
-                Else
-                    PAries.BringToFront()
-                    Sign.Text = "Aries"
-                End If
-            ElseIf Mdi.txtd.Value.Month = "5" Then
-                If Mdi.txtd.Value.Day > "20" Then
-                    PGemini.BringToFront()
-                    Sign.Text = "Gemini"
-                Else
-                    PTaurus.BringToFront()
-                    Sign.Text = "Taurus"
-                End If
-            ElseIf Mdi.txtd.Value.Month = "6" Then
-                If Mdi.txtd.Value.Day > "20" Then
-                    Sign.Text = "Cancer"
-                    PCancer.BringToFront()
-                Else
-                    Sign.Text = "Gemini"
-                    PGemini.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "7" Then
-                If Mdi.txtd.Value.Day > "20" Then
-                    Sign.Text = "Leo"
-                    PLeo.BringToFront()
-                Else
-                    Sign.Text = "Cancer"
-                    PCancer.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "8" Then
-                If Mdi.txtd.Value.Day > "21" Then
-                    Sign.Text = "Virgo"
-                    PVirgo.BringToFront()
-                Else
-                    Sign.Text = "Leo"
-                    PLeo.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "9" Then
-                If Mdi.txtd.Value.Day > "22" Then
-                    Sign.Text = "Libra"
-                    PLibra.BringToFront()
-                Else
-                    Sign.Text = "Virgo"
-                    PVirgo.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "10" Then
-                If Mdi.txtd.Value.Day > "22" Then
-                    Sign.Text = "Scorpio"
-                    PScorpio.BringToFront()
-                Else
-                    Sign.Text = "Libra"
-                    PLibra.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "11" Then
-                If Mdi.txtd.Value.Day > "22" Then
-                    Sign.Text = "Sagittarius"
-                    PSagittarius.BringToFront()
-                Else
-                    Sign.Text = "Scorpio"
-                    PScorpio.BringToFront()
-                End If
-            ElseIf Mdi.txtd.Value.Month = "12" Then
-                If Mdi.txtd.Value.Day > "20" Then
-                    Sign.Text = "Capricorn"
-                    PCapricorn.BringToFront()
-                Else
-                    Sign.Text = "Sagittarius"
-                    PSagittarius.BringToFront()
-                End If
-            End If
+            ShowSunSign(Me, Nothing)
             ' This re-enables the deck that Button1_Click disables after a reveal.
             Label4.Text = "Click On The Deck To Shuffle" : Panel1.Enabled = True
         Catch ex As Exception
@@ -240,122 +120,6 @@ ag:
     Private Sub PPisces_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PPisces.MouseHover, PTaurus.MouseHover, PAries.MouseHover, PCancer.MouseHover, PAquarius.MouseHover, PCapricorn.MouseHover, PGemini.MouseHover, PSagittarius.MouseHover, PScorpio.MouseHover, PLibra.MouseHover, PLeo.MouseHover, PVirgo.MouseHover
         Panel1.Cursor = Cursors.Hand
     End Sub
-    ''' <summary>
-    ''' P1 to P52 fill Panel2 on top of each other, and the one brought to the front is the card
-    ''' shown. A value outside 1 to 52 matches no branch, so the card shown before stays in front.
-    ''' </summary>
-    Public Sub card(ByVal vlu As Integer)
-        Try
-            If vlu = 1 Then
-                P1.BringToFront()
-            ElseIf vlu = 2 Then
-                P2.BringToFront()
-            ElseIf vlu = 3 Then
-                P3.BringToFront()
-            ElseIf vlu = 4 Then
-                P4.BringToFront()
-            ElseIf vlu = 5 Then
-                P5.BringToFront()
-            ElseIf vlu = 6 Then
-                P6.BringToFront()
-            ElseIf vlu = 7 Then
-                P7.BringToFront()
-            ElseIf vlu = 8 Then
-                P8.BringToFront()
-            ElseIf vlu = 9 Then
-                P9.BringToFront()
-            ElseIf vlu = 10 Then
-                P10.BringToFront()
-            ElseIf vlu = 11 Then
-                P11.BringToFront()
-            ElseIf vlu = 12 Then
-                P12.BringToFront()
-            ElseIf vlu = 13 Then
-                P13.BringToFront()
-            ElseIf vlu = 14 Then
-                P14.BringToFront()
-            ElseIf vlu = 15 Then
-                P15.BringToFront()
-            ElseIf vlu = 16 Then
-                P16.BringToFront()
-            ElseIf vlu = 17 Then
-                P17.BringToFront()
-            ElseIf vlu = 18 Then
-                P18.BringToFront()
-            ElseIf vlu = 19 Then
-                P19.BringToFront()
-            ElseIf vlu = 20 Then
-                P20.BringToFront()
-            ElseIf vlu = 21 Then
-                P21.BringToFront()
-            ElseIf vlu = 22 Then
-                P22.BringToFront()
-            ElseIf vlu = 23 Then
-                P23.BringToFront()
-            ElseIf vlu = 24 Then
-                P24.BringToFront()
-            ElseIf vlu = 25 Then
-                P25.BringToFront()
-            ElseIf vlu = 26 Then
-                P26.BringToFront()
-            ElseIf vlu = 27 Then
-                P27.BringToFront()
-            ElseIf vlu = 28 Then
-                P28.BringToFront()
-            ElseIf vlu = 29 Then
-                P29.BringToFront()
-            ElseIf vlu = 30 Then
-                P30.BringToFront()
-            ElseIf vlu = 31 Then
-                P31.BringToFront()
-            ElseIf vlu = 32 Then
-                P32.BringToFront()
-            ElseIf vlu = 33 Then
-                P33.BringToFront()
-            ElseIf vlu = 34 Then
-                P34.BringToFront()
-            ElseIf vlu = 35 Then
-                P35.BringToFront()
-            ElseIf vlu = 36 Then
-                P36.BringToFront()
-            ElseIf vlu = 37 Then
-                P37.BringToFront()
-            ElseIf vlu = 38 Then
-                P38.BringToFront()
-            ElseIf vlu = 39 Then
-                P39.BringToFront()
-            ElseIf vlu = 40 Then
-                P40.BringToFront()
-            ElseIf vlu = 41 Then
-                P41.BringToFront()
-            ElseIf vlu = 42 Then
-                P42.BringToFront()
-            ElseIf vlu = 43 Then
-                P43.BringToFront()
-            ElseIf vlu = 44 Then
-                P44.BringToFront()
-            ElseIf vlu = 45 Then
-                P45.BringToFront()
-            ElseIf vlu = 46 Then
-                P46.BringToFront()
-            ElseIf vlu = 47 Then
-                P47.BringToFront()
-            ElseIf vlu = 48 Then
-                P48.BringToFront()
-            ElseIf vlu = 49 Then
-                P49.BringToFront()
-            ElseIf vlu = 50 Then
-                P50.BringToFront()
-            ElseIf vlu = 51 Then
-                P51.BringToFront()
-            ElseIf vlu = 52 Then
-                P52.BringToFront()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         CardShuffle.LinkLabel1_LinkClicked(sender, e)
     End Sub

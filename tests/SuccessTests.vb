@@ -66,32 +66,24 @@ Public Class SuccessTests
     Public Sub HindiKeyboardTypesIntoQuestionBox()
         Dim scs As ScsFlr = ShuffledScsFlr("Hindi")
         Dim keyboard As HinKyBrd2 = Nothing
-        Dim link As Boolean, focused As String = "", typed As String = Nothing
-        ' Observed here, asserted below: the box is closed with Ok whatever happens.
         Answering(Sub() MyProject.Forms.Mdi.QOtr.PerformClick(),
                   Sub(dialog)
                       Dim box As ScsOtrQ = dialog
-                      Try
-                          link = box.kb.Visible
-                          GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box.kb, New Object() {New LinkLabelLinkClickedEventArgs(box.kb.Links(0))})
-                          keyboard = MyProject.Forms.HinKyBrd2
-                          For Each key As Button In New Button() {keyboard.Button2, keyboard.Button50, keyboard.Button34, keyboard.Button94}
-                              box.btnOk.Focus()
-                              key.PerformClick()
-                              If box.RichTextBox1.Focused Then focused &= key.Name & " "
-                          Next
-                          keyboard.Button1.PerformClick()
-                          keyboard.Button7.PerformClick()
-                          keyboard.Button13.PerformClick()
-                          typed = box.RichTextBox1.Text
-                      Finally
-                          box.btnOk.PerformClick()
-                      End Try
+                      Assert.True(box.kb.Visible)
+                      GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box.kb, New Object() {New LinkLabelLinkClickedEventArgs(box.kb.Links(0))})
+                      keyboard = MyProject.Forms.HinKyBrd2
+                      Assert.Equal(keyboard.Size, keyboard.MaximumSize)
+                      For Each key As Button In New Button() {keyboard.Button2, keyboard.Button50, keyboard.Button34, keyboard.Button94}
+                          box.btnOk.Focus()
+                          key.PerformClick()
+                          Assert.True(box.RichTextBox1.Focused, key.Name)
+                      Next
+                      keyboard.Button1.PerformClick()
+                      keyboard.Button7.PerformClick()
+                      keyboard.Button13.PerformClick()
+                      Assert.Equal("~^+", box.RichTextBox1.Text)
+                      box.btnOk.PerformClick()
                   End Sub)
-        Assert.True(link)
-        Assert.Equal(keyboard.Size, keyboard.MaximumSize)
-        Assert.Equal("Button2 Button50 Button34 Button94 ", focused)
-        Assert.Equal("~^+", typed)
         Assert.False(keyboard.Visible)
         Assert.Equal("~^+", scs.Qsn.Text)
         Assert.Equal("[H] Success", scs.RichTextBox1.Text)
