@@ -14,13 +14,6 @@ Public Class FutureTests
         Return screen
     End Function
 
-    ''' <summary>
-    ''' Clicks a Main Menu link as the user does.
-    ''' </summary>
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
     <Fact>
     Public Sub ShuffleThenQuestionShowsCardAndAnswer()
         Dim screen As CardShuffle = Shuffled()

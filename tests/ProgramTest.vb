@@ -18,6 +18,15 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Private Shared Sub Reset()
+        ' The X input focus goes back to the root before the windows go: a focus left on a
+        ' destroyed window crashes Mono at the next key event.
+        If focusGiven Then
+            Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+            XSetInputFocus(display, New IntPtr(1), 1, IntPtr.Zero)
+            XCloseDisplay(display)
+            WaitFor(Function() Form.ActiveForm Is Nothing)
+            focusGiven = False
+        End If
         Dim forms As Object = MyProject.Forms
         For Each p As PropertyInfo In forms.GetType().GetProperties()
             If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing)
@@ -101,6 +110,41 @@ Public MustInherit Class ProgramTest
                       details.btnPcd.PerformClick()
                   End Sub,
                   Says("This Is A Demo Version, So Every Time You'll Get Same Results.", DialogResult.OK))
+    End Sub
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Gives the form's window the X input focus, as a window manager does when the user clicks it;
+    ''' Xvfb has none, and SendKeys types into the active window only.
+    ''' </summary>
+    Private Shared focusGiven As Boolean
+
+    Protected Shared Sub GiveInputFocus(ByVal f As Form)
+        Dim hwndType As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
+        Dim hwnd As Object = hwndType.GetMethod("ObjectFromHandle").Invoke(Nothing, {f.Handle})
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(display, hwndType.GetField("whole_window", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(hwnd), 2, IntPtr.Zero)
+        XCloseDisplay(display)
+        focusGiven = True
+        WaitFor(Function() Form.ActiveForm Is f)
+    End Sub
+
+    Protected Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Date.Now.AddSeconds(3)
+        While Not condition() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a link label's link.
+    ''' </summary>
+    Protected Shared Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     Protected Shared Function Scalar(ByVal sql As String) As Object

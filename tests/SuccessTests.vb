@@ -70,7 +70,7 @@ Public Class SuccessTests
                   Sub(dialog)
                       Dim box As ScsOtrQ = dialog
                       Assert.True(box.kb.Visible)
-                      GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box.kb, New Object() {New LinkLabelLinkClickedEventArgs(box.kb.Links(0))})
+                      ClickLink(box.kb)
                       keyboard = MyProject.Forms.HinKyBrd2
                       Assert.Equal(keyboard.Size, keyboard.MaximumSize)
                       For Each key As Button In New Button() {keyboard.Button2, keyboard.Button50, keyboard.Button34, keyboard.Button94}
