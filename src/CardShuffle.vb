@@ -3,6 +3,12 @@
 ''' menu (q1 to q12 set ComboBox1.Text). The other reading screens were copied from this one.
 ''' </summary>
 Public Class CardShuffle
+    Inherits ReadingScreen
+
+    Public Sub New()
+        Text = "Know Your Future"
+    End Sub
+
     ''' <summary>
     ''' Clicking any sign picture (the deck) shuffles. Mdi also runs it when Mdi.Label9 is "1".
     ''' </summary>

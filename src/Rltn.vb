@@ -1,4 +1,11 @@
 Public Class Rltn
+    Inherits ReadingScreen
+
+    Public Sub New()
+        Text = "Relationship"
+        Qsn.Text = ""
+    End Sub
+
     ''' <summary>
     ''' Clicking the deck (the client's sign picture) shuffles once per client; Mdi calls this too
     ''' when the screen opens after the shuffle. The reading waits for a relation from Mdi's

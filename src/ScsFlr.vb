@@ -3,6 +3,13 @@
 ''' and its Scs text.
 ''' </summary>
 Public Class ScsFlr
+    Inherits ReadingScreen
+
+    Public Sub New()
+        Text = "Success Or Failure"
+        Qsn.Text = "Question"
+    End Sub
+
     ''' <summary>
     ''' Clicking any sign picture works the same as Button1. The first click shuffles once per
     ''' client (Mdi.Label9); the reveal then offers Mdi's Questions menu.

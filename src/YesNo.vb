@@ -3,6 +3,13 @@
 ''' Mdi's Questions menu, which sets ComboBox1.Text, and its yes/no answer is shown with a card.
 ''' </summary>
 Public Class YesNo
+    Inherits ReadingScreen
+
+    Public Sub New()
+        Text = "Yes Or No"
+        Qsn.Text = "Yes Or No :"
+    End Sub
+
     ''' <summary>
     ''' k counts reveals for this form instance. It starts at 1, so the first reveal reads "1 Time".
     ''' </summary>

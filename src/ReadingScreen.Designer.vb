@@ -1,5 +1,6 @@
+' The deck screen that Know Your Future, Yes Or No, Relationship and Success Or Failure share.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class YesNo
+Partial Public Class ReadingScreen
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -1391,7 +1392,6 @@ Partial Class YesNo
         Me.Qsn.Name = "Qsn"
         Me.Qsn.Size = New System.Drawing.Size(572, 112)
         Me.Qsn.TabIndex = 26
-        Me.Qsn.Text = "Yes Or No :"
         Me.Qsn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Qsn.Visible = False
         '
@@ -1427,7 +1427,7 @@ Partial Class YesNo
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Label7.Visible = False
         '
-        'YesNo
+        'ReadingScreen
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -1439,9 +1439,8 @@ Partial Class YesNo
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Name = "YesNo"
+        Me.Name = "ReadingScreen"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Yes Or No"
         Me.Panel1.ResumeLayout(False)
         CType(Me.PPisces, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PTaurus, System.ComponentModel.ISupportInitialize).EndInit()
