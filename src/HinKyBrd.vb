@@ -52,7 +52,9 @@ Partial Public Class HinKyBrd
             ' window.
             Me.MaximumSize = Me.Size
             Me.MinimumSize = Me.Size
-            ' Moves the window down by 181 pixels from where it opened.
+            ' Moves the window down by 181 pixels from where it opened; Manual keeps it from being
+            ' centred again after Load.
+            Me.StartPosition = FormStartPosition.Manual
             Me.Location = New Point(Me.Location.X, Me.Location.Y + 181)
         Catch ex As Exception
             MsgBox(ex.Message)

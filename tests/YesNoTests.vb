@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' File > Yes Or No, its questions from the Questions menu and OtrQsn, and the Hindi keyboard that
 ''' types into OtrQsn.
@@ -98,7 +96,7 @@ Public Class YesNoTests
     End Sub
 
     <Fact>
-    Public Sub HindiKeyboardLoadFixesItsSize()
+    Public Sub HindiKeyboardLoadFixesItsSizeAndOpensBelowCentre()
         ShuffledYesNo("Hindi")
         Dim keyboard As HinKyBrd = Nothing
         Answering(Sub() MyProject.Forms.Mdi.y13.PerformClick(),
@@ -108,6 +106,7 @@ Public Class YesNoTests
                       CType(dialog, OtrQsn).btnCncl.PerformClick()
                   End Sub)
         Assert.Equal(keyboard.Size, keyboard.MaximumSize)
+        Assert.Equal((Screen.PrimaryScreen.WorkingArea.Height - keyboard.Height) \ 2 + 181, keyboard.Top)
     End Sub
 
     <Fact>
