@@ -115,6 +115,25 @@ Partial Class FClr
     End Sub
 
     ''' <summary>
+    ''' Shows card c on even seconds of the clock and c1 on odd ones, so the picture flips about
+    ''' once a second whatever the tick interval.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Try
+            tm = CInt((DateTime.Now.Second.ToString))
+            If tm Mod 2 = 0 Then
+                Call card(c)
+                Panel2.Visible = True
+            Else
+                Call card(c1)
+                Panel2.Visible = True
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Brings picture box Pn to front for card number n; numbers outside 1 to 52 change nothing.
     ''' The image each box holds is set in the designer.
     ''' </summary>
