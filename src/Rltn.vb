@@ -119,8 +119,7 @@ Public Class Rltn
         End Try
     End Sub
     ''' <summary>
-    ''' P1 to P52 fill Panel2 on top of each other, and the one brought to the front is the card
-    ''' shown. A value outside 1 to 52 matches no branch, so the card shown before stays in front.
+    ''' Brings card vlu, picture Pvlu, to the front; a value with no picture changes nothing.
     ''' </summary>
     Public Sub card(ByVal vlu As Integer)
         ShowCard(Me, vlu)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class FutureTests
     Inherits ProgramTest
 
@@ -43,7 +41,7 @@ Public Class FutureTests
     End Sub
 
     <Fact>
-    Public Sub QuestionAskedAgainShowsSavedAnswer()
+    Public Sub QuestionAskedAgainShowsSavedAnswerAndReplacesItsPrintRow()
         Dim screen As CardShuffle = Shuffled()
         Dim main As Mdi = MyProject.Forms.Mdi
         main.q1.PerformClick()
@@ -54,15 +52,6 @@ Public Class FutureTests
         Assert.Equal("Wealth and good fortune come your way", screen.RichTextBox1.Text)
         Assert.Equal(0, screen.Panel2.Controls.GetChildIndex(screen.P4))
         Assert.Equal(2L, Scalar("Select count(*) from SaveQA"))
-    End Sub
-
-    <Fact>
-    Public Sub QuestionAskedAgainReplacesItsPrintRow()
-        Dim screen As CardShuffle = Shuffled()
-        Dim main As Mdi = MyProject.Forms.Mdi
-        main.q1.PerformClick()
-        main.q2.PerformClick()
-        main.q1.PerformClick()
         Assert.Equal(2L, Scalar("Select count(*) from Prnt"))
         Assert.Equal(3L, Scalar("Select Id from Prnt where Qsn='" & main.q1.Text.Replace("'", "''") & "'"))
     End Sub

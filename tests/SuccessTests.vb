@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' File > Success Or Failure (ScsFlr), its question box ScsOtrQ and the Hindi keyboard HinKyBrd2.
 ''' </summary>
@@ -59,8 +57,8 @@ Public Class SuccessTests
     End Sub
 
     ''' <summary>
-    ''' Under Mono on Xvfb there is no active window, so SendKeys types nothing: the sending keys
-    ''' are checked by the focus they give the question box, the appending keys by their text.
+    ''' The test gives no window the X input focus, so SendKeys types nothing: the sending keys are
+    ''' checked by the focus they give the question box, the appending keys by their text.
     ''' </summary>
     <Fact>
     Public Sub HindiKeyboardTypesIntoQuestionBox()
@@ -73,6 +71,7 @@ Public Class SuccessTests
                       ClickLink(box.kb)
                       keyboard = MyProject.Forms.HinKyBrd2
                       Assert.Equal(keyboard.Size, keyboard.MaximumSize)
+                      Assert.Equal((Screen.PrimaryScreen.WorkingArea.Height - keyboard.Height) \ 2 + 181, keyboard.Top)
                       For Each key As Button In New Button() {keyboard.Button2, keyboard.Button50, keyboard.Button34, keyboard.Button94}
                           box.btnOk.Focus()
                           key.PerformClick()
