@@ -401,8 +401,8 @@ Partial Public Class FClr
                                     If MyReader.Read = True Then
 
                                         ' In this pass a neighbour counts only when its Card is
-                                        ' above 27. Card 27 or lower resets xQ to 0.
-                                        If MyReader("Card") > 27 Then
+                                        ' 27 or above. Card 26 or lower resets xQ to 0.
+                                        If MyReader("Card") >= 27 Then
 
                                             If Mdi.Eng.Checked = True Then
                                                 executereader("Select * from CardValue where CardNo=" & MyReader("Card") & "")
@@ -444,7 +444,7 @@ Partial Public Class FClr
 
                                     If MyReader.Read = True Then
 
-                                        If MyReader("Card") > 27 Then
+                                        If MyReader("Card") >= 27 Then
 
                                             If Mdi.Eng.Checked = True Then
                                                 executereader("Select * from CardValue where CardNo=" & MyReader("Card") & "")
@@ -489,7 +489,7 @@ Partial Public Class FClr
 
                                     If MyReader.Read = True Then
 
-                                        If MyReader("Card") > 27 Then
+                                        If MyReader("Card") >= 27 Then
 
                                             If Mdi.Eng.Checked = True Then
                                                 executereader("Select * from CardValue where CardNo=" & MyReader("Card") & "")
@@ -531,7 +531,7 @@ Partial Public Class FClr
 
                                     If MyReader.Read = True Then
 
-                                        If MyReader("Card") > 27 Then
+                                        If MyReader("Card") >= 27 Then
 
                                             If Mdi.Eng.Checked = True Then
                                                 executereader("Select * from CardValue where CardNo=" & MyReader("Card") & "")
