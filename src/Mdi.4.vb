@@ -173,8 +173,9 @@ Partial Public Class Mdi
                             executereader("Select * from UsrInfo where MblNo='" + SqlQuote(Mbl.Text) + "'")
                             If MyReader.Read Then
                                 ' An existing client's Nme is rewritten with the current counter
-                                ' value, and the counter is not advanced for them.
+                                ' value, and the counter is then advanced so that value is not reused.
                                 executenonquery("Update UsrInfo set Name='" & SqlQuote(Nme.Text) & "',DOB='" & SqlQuote(Label11.Text) & "',Nme='" & bn & " - " & SqlQuote(Nme.Text) & "',DOE='" & Date.Now.ToShortDateString & "'" + "where MblNo='" & SqlQuote(MyReader("MblNo")) & "'")
+                                executenonquery("Update BNme set v='" & bn + 1 & "' where Id=1")
 
                             End If
                         Else
@@ -182,7 +183,7 @@ Partial Public Class Mdi
                             ' in Nme.
                             executenonquery("Insert into UsrInfo(Name,Nme,MblNo,DOB,DOE)values('" & SqlQuote(Nme.Text) & "','" & bn & " - " & SqlQuote(Nme.Text) & "','" & SqlQuote(Mbl.Text) & "','" & SqlQuote(Label11.Text) & "','" & Date.Now.ToShortDateString & "')")
 
-                            ' The counter advances only when a new UsrInfo row is inserted, so
+                            ' The counter advances whenever a counter value is written to Nme, so
                             ' each new client gets the next number. For example, V = 12 stores Nme
                             ' "12 - <name>" and sets V to 13.
                             executenonquery("Update BNme set v='" & bn + 1 & "' where Id=1")
