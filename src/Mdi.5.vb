@@ -429,6 +429,7 @@ Partial Public Class Mdi
                     q12.Text = MyReader!Q
                 End If
                 ' ID<13 keeps the shuffle combo to the same twelve questions as the menu.
+                CardShuffle.ComboBox1.Items.Clear()
                 entry_combo("Select Q from Ques where ID<13 order by ID", CardShuffle.ComboBox1)
                 CardShuffle.Qsn.Font = New System.Drawing.Font("Nina", 9.75!, System.Drawing.FontStyle.Bold)
                 CardShuffle.RichTextBox1.Font = New System.Drawing.Font("Arial", 12.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
