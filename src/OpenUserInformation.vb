@@ -33,16 +33,16 @@ Public Class OpenUserInformation
                 If MyReader.Read Then
                     ' If the name already exists, the DOB is appended as "Name [DOB]". This keeps
                     ' names distinct, because name lookups take only the first matching row.
-                    If execute_scalar("Select count(*) from UsrInfo where Nme='" & txtName.Text.Replace("'", "''") & "'") > 0 Then
+                    If execute_scalar("Select count(*) from UsrInfo where Nme='" & txtName.Text.Replace("'", "''") & "' and MblNo<>'" & txtMbl.Text.Replace("'", "''") & "'") > 0 Then
                         executenonquery("Update UsrInfo set Nme='" & txtName.Text.Replace("'", "''") & " [" & txtDOB.Text & "]',DOB='" & txtDOB.Text & "',DOE='" & Date.Now.ToShortDateString & "'where MblNo='" & MyReader("MblNo").ToString().Replace("'", "''") & "'")
                     Else
                         executenonquery("Update UsrInfo set Nme='" & txtName.Text.Replace("'", "''") & "',DOB='" & txtDOB.Text & "',DOE='" & Date.Now.ToShortDateString & "'where MblNo='" & MyReader("MblNo").ToString().Replace("'", "''") & "'")
                     End If
                 Else
                     If execute_scalar("Select count(*) from UsrInfo where Nme='" & txtName.Text.Replace("'", "''") & "'") > 0 Then
-                        executenonquery("Insert into UsrInfo(Name,MblNo,DOB,DOE)values('" & txtName.Text.Replace("'", "''") & " [" & txtDOB.Text & "]','" & txtMbl.Text.Replace("'", "''") & "','" & txtDOB.Text & "','" & Date.Now.ToShortDateString & "')")
+                        executenonquery("Insert into UsrInfo(Nme,MblNo,DOB,DOE)values('" & txtName.Text.Replace("'", "''") & " [" & txtDOB.Text & "]','" & txtMbl.Text.Replace("'", "''") & "','" & txtDOB.Text & "','" & Date.Now.ToShortDateString & "')")
                     Else
-                        executenonquery("Insert into UsrInfo(Name,MblNo,DOB,DOE)values('" & txtName.Text.Replace("'", "''") & "','" & txtMbl.Text.Replace("'", "''") & "','" & txtDOB.Text & "','" & Date.Now.ToShortDateString & "')")
+                        executenonquery("Insert into UsrInfo(Nme,MblNo,DOB,DOE)values('" & txtName.Text.Replace("'", "''") & "','" & txtMbl.Text.Replace("'", "''") & "','" & txtDOB.Text & "','" & Date.Now.ToShortDateString & "')")
                     End If
                 End If
                 Mdi.Label3.Text = txtMbl.Text
