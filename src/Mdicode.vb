@@ -76,6 +76,7 @@ Partial Public Class Mdi
                 End If
                 ' ID<13 ordered by ID gives the combo the same twelve questions, in the same
                 ' order, as q1 to q12.
+                CardShuffle.ComboBox1.Items.Clear()
                 entry_combo("Select Q from QuesH where ID<13 order by ID", CardShuffle.ComboBox1)
                 CardShuffle.Qsn.Font = New Font("FS Hindi", 12, FontStyle.Bold, GraphicsUnit.Point, 0)
                 CardShuffle.RichTextBox1.Font = New Font("FS Hindi", 12.7, FontStyle.Regular, GraphicsUnit.Point, 0)
