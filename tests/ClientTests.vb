@@ -181,6 +181,7 @@ Public Class ClientTests
         Assert.Equal(Scalar("Select Q from QuesH where ID=12"), main.q12.Text)
         Assert.Equal("FS Hindi", main.q1.Font.OriginalFontName)
         Assert.Contains(Scalar("Select Q from QuesH where ID=12"), MyProject.Forms.CardShuffle.ComboBox1.Items.Cast(Of Object)())
+        Assert.Equal(12, MyProject.Forms.CardShuffle.ComboBox1.Items.Count)
         Assert.Equal(Scalar("Select RltnWth from RltnshpH order by RltnWth"), main.ToolStripComboBox1.Items(0))
         Assert.Equal("FS Hindi", main.ToolStripComboBox1.Font.OriginalFontName)
 
@@ -212,6 +213,7 @@ Public Class ClientTests
         Assert.True(main.Eng.Checked)
         Assert.Equal(Scalar("Select Q from Ques where ID=1"), main.q1.Text)
         Assert.Equal("Tahoma", main.q1.Font.OriginalFontName)
+        Assert.Equal(12, MyProject.Forms.CardShuffle.ComboBox1.Items.Count)
         Assert.Equal(Scalar("Select RltnWth from Rltnshp order by RltnWth"), main.ToolStripComboBox1.Items(0))
     End Sub
 End Class

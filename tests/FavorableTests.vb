@@ -133,6 +133,7 @@ Public Class FavorableTests
     <InlineData("Update Cards set Card=12 where Id=28;Update Cards set Card=28 where Id=12", "Combination Of Purple and Brown, Red and Green Is Favorable And Red and Black Is Un-Favorable For You.")>
     <InlineData("Update Cards set Card=17 where Id=16;Update Cards set Card=16 where Id=17", "Red and Green And Combination Of Red and Green, Pink and Blue Is Favorable And Red and Black Is Un-Favorable For You.")>
     <InlineData("Update Cards set Card=39 where Id=30;Update Cards set Card=30 where Id=39;Update Cards set Card=25 where Id=16;Update Cards set Card=16 where Id=25", "Red and Green, Purple and Silver Is Favorable And Combination Of Red and Grey, Pink and Purple Is Un-Favorable For You.")>
+    <InlineData("Update Cards set Card=39 where Id=30;Update Cards set Card=30 where Id=39;Update Cards set Card=25 where Id=16;Update Cards set Card=16 where Id=25;Update Cards set Card=27 where Id=28;Update Cards set Card=28 where Id=27", "Red and Green, Purple and Silver Is Favorable And Combination Of Red and Grey, Pink and Purple Is Un-Favorable For You.")>
     <InlineData("Update Cards set Card=38 where Id=28;Update Cards set Card=28 where Id=38", "Red and Green Is Favorable And Red and Black And Combination Of Purple and Orange, Red and Black Is Un-Favorable For You.")>
     Public Sub FavorableColorsReadsTheBands(ByVal rows As String, ByVal answer As String)
         ReadDeck(Function(m) m.FavorableColorsToolStripMenuItem, Sub() MyProject.Forms.FClr.Button1_Click(Nothing, EventArgs.Empty), rows)

@@ -233,4 +233,14 @@ Public Class OpenSaveTests
         Assert.Equal(0L, Scalar("Select count(*) from Prnt"))
         Assert.Empty(Application.OpenForms.Cast(Of Form)())
     End Sub
+
+    <Fact>
+    Public Sub ClosingMainWindowRenumbersExistingClientAndAdvancesSerial()
+        Scalar("Insert into UsrInfo(Name,Nme,MblNo,DOB,DOE) values('RAMU','7 - RAMU','9876543210','01/01/1900','01/01/2000')")
+        StartWithClient()
+        Reading()
+        Answering(Sub() MyProject.Forms.Mdi.Close(), Says(SavePrompt, DialogResult.Yes), Says("Record Saved.", DialogResult.OK))
+        Assert.Equal("1 - RAM", Scalar("Select Nme from UsrInfo"))
+        Assert.Equal(2L, Scalar("Select V from BNme where Id=1"))
+    End Sub
 End Class
