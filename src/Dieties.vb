@@ -58,7 +58,7 @@ ag:
                 If Label1.Text = "1 Times" Then Label1.Text = "1 Time"
                 Panel1.Location = New Point(Panel1.Location.X, Panel1.Location.Y)
                 Label4.BringToFront() : ComboBox1.Focus()
-                ' Disabling the deck stops a second click from revealing again. CardShuffle_Load
+                ' Disabling the deck stops a second click from revealing again. Dieties_Load
                 ' is where it is enabled again.
                 Panel1.Enabled = False
                 Button3_Click(sender, e)
@@ -162,7 +162,7 @@ ag:
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Dieties_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If Mdi.Label9.Text = "0" Then
                 Label5.Visible = True

@@ -72,7 +72,7 @@ Partial Class FClr
     ''' </summary>
     Friend WithEvents LinkLabel1 As Windows.Forms.LinkLabel
 
-    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FClr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If Mdi.Label9.Text = "0" Then
                 Label5.Visible = True

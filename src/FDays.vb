@@ -296,7 +296,7 @@ GenNum:
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FDays_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If Mdi.Label9.Text = "0" Then
                 Me.Label5.Visible = True

@@ -373,7 +373,7 @@ Public Class FMnth
 
     End Sub
 
-    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FMnth_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If Mdi.Label9.Text = "0" Then
                 Label5.Visible = True

@@ -80,7 +80,7 @@ Partial Public Class FNum
         MyBase.Dispose(disposing)
     End Sub
 
-    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FNum_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If Mdi.Label9.Text = "0" Then
                 Label5.Visible = True

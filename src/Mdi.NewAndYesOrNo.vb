@@ -213,7 +213,7 @@ Partial Public Class Mdi
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub RemedyForAllProblems_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Mdi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The splash control is shrunk to nothing rather than closed.
             Splsh.Height = 0

@@ -135,7 +135,7 @@ Partial Public Class Mdi
         End Try
     End Sub
 
-    Private Sub RemedyForAllProblems_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Mdi_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
         Try
             ' When Label8 is "10", the staged reading is discarded on close without asking.

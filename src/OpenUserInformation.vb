@@ -138,7 +138,7 @@ Public Class OpenUserInformation
         End Try
     End Sub
 
-    Private Sub UserInformation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OpenUserInformation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Equal minimum and maximum sizes keep the window at its designed size.
             Me.MaximumSize = Me.Size

@@ -56,7 +56,7 @@ Public Class Remedies
                     Panel1.Location = New Point(Panel1.Location.X, Panel1.Location.Y)
                     Label4.BringToFront()
                     ComboBox1.Focus()
-                    ' This disables the deck after a draw. CardShuffle_Load enables it again.
+                    ' This disables the deck after a draw. Remedies_Load enables it again.
                     Panel1.Enabled = False
                     Button3_Click(sender, e)
                     RichTextBox1.Visible = True
@@ -152,7 +152,7 @@ Public Class Remedies
 
     End Sub
 
-    Private Sub CardShuffle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Remedies_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If Mdi.Label9.Text = "0" Then
                 Label5.Visible = True

@@ -6,7 +6,7 @@ Public Class UserInformation
     Dim bn As Long
 
 
-    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMbl.KeyPress
+    Private Sub txtMbl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMbl.KeyPress
         Try
             ' This rejects every key for which IsNumber is false, including control keys that
             ' IsNumber does not accept.
@@ -17,7 +17,7 @@ Public Class UserInformation
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSvePrcd.Click
+    Private Sub btnSvePrcd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSvePrcd.Click
         Try
             ' A blank or all-space number is refused before any digit or length check.
             If txtMbl.Text <> "" And txtMbl.Text.Trim() <> "" Then
