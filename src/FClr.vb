@@ -120,7 +120,7 @@ Partial Class FClr
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            tm = CInt((DateTime.Now.Second.ToString))
+            tm = DateTime.Now.Second
             If tm Mod 2 = 0 Then
                 Call card(c)
                 Panel2.Visible = True

@@ -597,7 +597,7 @@ Public Class FMnth
 
         Try
 
-            tm = CInt((DateTime.Now.Second.ToString))
+            tm = DateTime.Now.Second
             If tm Mod 2 = 0 Then
                 Call card(c)
                 Panel2.Visible = True

@@ -128,7 +128,7 @@ Partial Public Class FNum
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            tm = CInt((DateTime.Now.Second.ToString))
+            tm = DateTime.Now.Second
             If tm Mod 2 = 0 Then
                 Call card(c)
                 Panel2.Visible = True

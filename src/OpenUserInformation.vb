@@ -272,14 +272,13 @@ Public Class OpenUserInformation
                 ' Backspace has not yet removed the last digit, so the number is cut by one digit
                 ' with arithmetic. For example, 98765 gives a remainder of 5, then 98760, and
                 ' 98760 / 10 = 9876.
-                Dim ab As Double = txtMbl.Text
-                Dim cc As Double = ab Mod 10
-                Dim dd As Double = cc
-                Dim aa As Double = ab - dd
-                entry_combo("Select Nme from UsrInfo where MblNo='" & aa / 10 & "'", txtName)
+                Dim number As Double = txtMbl.Text
+                Dim lastDigit As Double = number Mod 10
+                Dim zeroed As Double = number - lastDigit
+                entry_combo("Select Nme from UsrInfo where MblNo='" & zeroed / 10 & "'", txtName)
 
 
-                executereader("Select * from UsrInfo where MblNo='" & aa / 10 & "'")
+                executereader("Select * from UsrInfo where MblNo='" & zeroed / 10 & "'")
 
                 If MyReader.Read Then
                     txtName.Text = MyReader("Nme")
