@@ -109,9 +109,9 @@ ag:
             Panel2.Visible = True
             ' One print row per question: a repeat replaces the question's row. The new Id follows
             ' the old maximum (read before the delete; 0 when Prnt is empty).
-            Dim Mxc As Integer = execute_scalar("Select max(Id) from Prnt")
+            Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
             executenonquery("Delete * from Prnt where Qsn=?", Qsn.Text)
-            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, Mxc + 1)
+            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, maxId + 1)
             RichTextBox1.Visible = True : Qsn.Visible = True : Label3.Visible = True : Label7.Visible = True
             ' This puts the caret after the last character of the answer.
             RichTextBox1.Select(RichTextBox1.Text.Length, RichTextBox1.Text.Length)

@@ -141,19 +141,19 @@ ag:
                     End If
                 End If
             End If
-            Dim Ccn As Integer
-            Ccn = Module1.execute_scalar("Select count(Id) from Prnt")
-            If Ccn < 1 Then
+            Dim rowCount As Integer
+            rowCount = Module1.execute_scalar("Select count(Id) from Prnt")
+            If rowCount < 1 Then
                 Module1.executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Qsn.Text.Replace("'", "''") & "','" & Mdi.Label10.Text.Replace("'", "''") & "','" & RichTextBox1.Text.Replace("'", "''") & "','" & Mdi.Nme.Text.Replace("'", "''") & "','" & Mdi.Mbl.Text.Replace("'", "''") & "','" & 1 & "')")
             Else
-                ' Mxc is read before the delete below, so the new Id follows the old maximum. With
+                ' maxId is read before the delete below, so the new Id follows the old maximum. With
                 ' Ids 1, 2 and 3, where 3 has the same Qsn, row 3 is deleted and the new row still
                 ' gets Id 4.
-                Dim Mxc As Integer = Module1.execute_scalar("Select max(Id) from Prnt")
+                Dim maxId As Integer = Module1.execute_scalar("Select max(Id) from Prnt")
                 ' Removing rows with the same question text first keeps one print row per
                 ' question. A repeat reveal replaces that row rather than adding another.
                 Module1.executenonquery("Delete * from Prnt where Qsn='" & Qsn.Text.Replace("'", "''") & "'")
-                Module1.executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Qsn.Text.Replace("'", "''") & "','" & Mdi.Label10.Text.Replace("'", "''") & "','" & RichTextBox1.Text.Replace("'", "''") & "','" & Mdi.Nme.Text.Replace("'", "''") & "','" & Mdi.Mbl.Text.Replace("'", "''") & "','" & Mxc + 1 & "')")
+                Module1.executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Qsn.Text.Replace("'", "''") & "','" & Mdi.Label10.Text.Replace("'", "''") & "','" & RichTextBox1.Text.Replace("'", "''") & "','" & Mdi.Nme.Text.Replace("'", "''") & "','" & Mdi.Mbl.Text.Replace("'", "''") & "','" & maxId + 1 & "')")
             End If
             ' This is reached only when nothing above threw. A failed reveal therefore leaves the
             ' counter unchanged.

@@ -8,7 +8,7 @@ Partial Public Class FClr
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             Dim fst_s, scnd_s As String
-            Dim mnth, strnth, strthVal, i, xQ, qj, yQZ As Integer
+            Dim mnth, strnth, strthVal, i, combinations, qj, yQZ As Integer
             Dim bth As String
             Dim Qn As Integer
 
@@ -19,7 +19,7 @@ Partial Public Class FClr
             qj = 1
 
             yQZ = 0
-            xQ = 0
+            combinations = 0
 
             ' Crd2 is rebuilt from Cards on every click, so neighbour lookups by Id see the stored
             ' layout.
@@ -116,8 +116,8 @@ Partial Public Class FClr
                                         If MyReader.Read = True Then
 
                                             ' A neighbour whose vlu is "10" to "13" adds no colour
-                                            ' and leaves xQ unchanged. A neighbour with Card 27 or
-                                            ' above resets xQ to 0 at the Else below.
+                                            ' and leaves combinations unchanged. A neighbour with Card 27 or
+                                            ' above resets combinations to 0 at the Else below.
                                             If MyReader("vlu") <> "11" And MyReader("vlu") <> "13" And MyReader("vlu") <> "12" And MyReader("vlu") <> "10" Then
                                                 If scnd_s = "" Then
                                                     scnd_s = MyReader("F_C")
@@ -130,11 +130,11 @@ Partial Public Class FClr
                                                     End If
 
                                                 End If
-                                                xQ += 1
+                                                combinations += 1
                                             End If
                                         End If
                                     Else
-                                        xQ = 0
+                                        combinations = 0
                                     End If
 
                                 End If
@@ -170,11 +170,11 @@ Partial Public Class FClr
                                                         scnd_s += "] " + MyReader("F_C")
                                                     End If
                                                 End If
-                                                xQ += 1
+                                                combinations += 1
                                             End If
                                         End If
                                     Else
-                                        xQ = 0
+                                        combinations = 0
                                     End If
 
                                 End If
@@ -213,11 +213,11 @@ Partial Public Class FClr
                                                         scnd_s += "] " + MyReader("F_C")
                                                     End If
                                                 End If
-                                                xQ += 1
+                                                combinations += 1
                                             End If
                                         End If
                                     Else
-                                        xQ = 0
+                                        combinations = 0
                                     End If
 
                                 End If
@@ -252,11 +252,11 @@ Partial Public Class FClr
 
                                                     End If
                                                 End If
-                                                xQ += 1
+                                                combinations += 1
                                             End If
                                         End If
                                     Else
-                                        xQ = 0
+                                        combinations = 0
                                     End If
 
                                 End If
@@ -290,8 +290,8 @@ Partial Public Class FClr
                 End If
             End If
             ' The combination is shown only when at least two qualifying neighbours were counted
-            ' since xQ was last reset.
-            If scnd_s <> "" And xQ > 1 Then
+            ' since combinations was last reset.
+            If scnd_s <> "" And combinations > 1 Then
 
 
                 If Mdi.Eng.Checked = True Then
@@ -303,7 +303,7 @@ Partial Public Class FClr
 
             End If
 
-            If scnd_s <> "" And fst_s <> "" And xQ > 1 Then
+            If scnd_s <> "" And fst_s <> "" And combinations > 1 Then
 
 
                 If Mdi.Eng.Checked = True Then
@@ -317,7 +317,7 @@ Partial Public Class FClr
 
             ' When there is no direct colour and no qualifying combination, the all-colours
             ' message is shown. yQZ = 5 then skips the whole unfavourable pass.
-            If scnd_s = "" Or xQ < 2 Then
+            If scnd_s = "" Or combinations < 2 Then
 
                 If fst_s = "" Then
                     If Mdi.Eng.Checked = True Then
@@ -339,7 +339,7 @@ Partial Public Class FClr
             strthVal = 53
             qj = 1
 
-            xQ = 0
+            combinations = 0
             Dim d_m As Integer = 0
 
             ' Deletes each card whose Str is exactly 26 above one of the low cards. With 5 and 31
@@ -401,7 +401,7 @@ Partial Public Class FClr
                                     If MyReader.Read = True Then
 
                                         ' In this pass a neighbour counts only when its Card is
-                                        ' 27 or above. Card 26 or lower resets xQ to 0.
+                                        ' 27 or above. Card 26 or lower resets combinations to 0.
                                         If MyReader("Card") >= 27 Then
 
                                             If Mdi.Eng.Checked = True Then
@@ -426,11 +426,11 @@ Partial Public Class FClr
 
 
                                                     End If
-                                                    xQ += 1
+                                                    combinations += 1
                                                 End If
                                             End If
                                         Else
-                                            xQ = 0
+                                            combinations = 0
                                         End If
 
                                     End If
@@ -468,11 +468,11 @@ Partial Public Class FClr
 
 
                                                     End If
-                                                    xQ += 1
+                                                    combinations += 1
                                                 End If
                                             End If
                                         Else
-                                            xQ = 0
+                                            combinations = 0
                                         End If
 
                                     End If
@@ -513,11 +513,11 @@ Partial Public Class FClr
 
                                                         End If
                                                     End If
-                                                    xQ += 1
+                                                    combinations += 1
                                                 End If
                                             End If
                                         Else
-                                            xQ = 0
+                                            combinations = 0
                                         End If
 
                                     End If
@@ -551,11 +551,11 @@ Partial Public Class FClr
 
                                                         End If
                                                     End If
-                                                    xQ += 1
+                                                    combinations += 1
                                                 End If
                                             End If
                                         Else
-                                            xQ = 0
+                                            combinations = 0
                                         End If
 
                                     End If
@@ -585,7 +585,7 @@ Partial Public Class FClr
                         RichTextBox1.Text = ntst & "vkSj " & fst_s & " v’kqÒ gSA "
                     End If
                 End If
-                If scnd_s <> "" And xQ > 1 Then
+                If scnd_s <> "" And combinations > 1 Then
                     If Mdi.Eng.Checked = True Then
                         RichTextBox1.Text = ntst & "And Combination Of " & scnd_s & " Is Un-Favorable For You."
 
@@ -594,7 +594,7 @@ Partial Public Class FClr
                     End If
 
                 End If
-                If scnd_s <> "" And fst_s <> "" And xQ > 1 Then
+                If scnd_s <> "" And fst_s <> "" And combinations > 1 Then
                     If Mdi.Eng.Checked = True Then
                         RichTextBox1.Text = ntst & "And " & fst_s & " And Combination Of " & scnd_s & " Is Un-Favorable For You."
 
@@ -606,7 +606,7 @@ Partial Public Class FClr
                 End If
 
 
-                If scnd_s = "" Or xQ < 2 Then
+                If scnd_s = "" Or combinations < 2 Then
 
                     If fst_s = "" Then
 
@@ -615,21 +615,21 @@ Partial Public Class FClr
             Else
 
             End If
-            Dim n_Qst As Integer
-            n_Qst = execute_scalar("Select count(Id) from Prnt")
+            Dim rowCount As Integer
+            rowCount = execute_scalar("Select count(Id) from Prnt")
             ' The first stored answer gets Id 1.
-            If n_Qst < 1 Then
+            If rowCount < 1 Then
 
                 ' Single quotes are doubled so each text stays inside its SQL string literal.
                 executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & 1 & "')")
             Else
-                Dim r_Qst As Integer
+                Dim maxId As Integer
                 ' max(Id) is taken before the delete. A question asked again is removed and
                 ' re-added at the end, one above the previous maximum Id.
-                r_Qst = execute_scalar("Select max(Id) from Prnt")
+                maxId = execute_scalar("Select max(Id) from Prnt")
 
                 executenonquery("Delete * from Prnt where Qsn='" & Replace(Qsn.Text, "'", "''") & "'")
-                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & r_Qst + 1 & "')")
+                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & maxId + 1 & "')")
 
             End If
 

@@ -283,12 +283,12 @@ GenNum:
             ' An empty table gets Id 1. Otherwise the old row for this question is replaced, and
             ' the new row takes max(Id)+1. The max is read before the delete, so Ids 1 to 3 with
             ' row 3 replaced gives Id 4.
-            Dim cn2 As Integer = execute_scalar("Select count(Id) from Prnt")
-            If cn2 < 1 Then executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & SqlText(Me.Qsn.Text) & "','" & SqlText(Mdi.Label10.Text) & "','" & SqlText(Me.RichTextBox1.Text) & "','" & SqlText(Mdi.Nme.Text) & "','" & SqlText(Mdi.Mbl.Text) & "','" & 1 & "')")
-            If cn2 >= 1 Then
-                Dim cno As Integer = execute_scalar("Select max(Id) from Prnt")
+            Dim rowCount As Integer = execute_scalar("Select count(Id) from Prnt")
+            If rowCount < 1 Then executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & SqlText(Me.Qsn.Text) & "','" & SqlText(Mdi.Label10.Text) & "','" & SqlText(Me.RichTextBox1.Text) & "','" & SqlText(Mdi.Nme.Text) & "','" & SqlText(Mdi.Mbl.Text) & "','" & 1 & "')")
+            If rowCount >= 1 Then
+                Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
                 executenonquery("Delete * from Prnt where Qsn='" & SqlText(Qsn.Text) & "'")
-                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & SqlText(Me.Qsn.Text) & "','" & SqlText(Mdi.Label10.Text) & "','" & SqlText(Me.RichTextBox1.Text) & "','" & SqlText(Mdi.Nme.Text) & "','" & SqlText(Mdi.Mbl.Text) & "','" & cno + 1 & "')")
+                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & SqlText(Me.Qsn.Text) & "','" & SqlText(Mdi.Label10.Text) & "','" & SqlText(Me.RichTextBox1.Text) & "','" & SqlText(Mdi.Nme.Text) & "','" & SqlText(Mdi.Mbl.Text) & "','" & maxId + 1 & "')")
             End If
             qsnCountr = qsnCountr + 1
 

@@ -128,8 +128,8 @@ Public Class FMnth
             Dim vlu As Integer = 0
             Dim vlu1 As Integer = 0
 
-            Dim a_a As Integer = 0
-            Dim a_b As Integer = 0
+            Dim lowStrength As Integer = 0
+            Dim highStrength As Integer = 0
 
             Dim i As Integer = 1
 
@@ -163,9 +163,9 @@ Public Class FMnth
                     executereader("Select * from CardValueH where CardNo=" & execute_scalar("Select min(Str) from FvDyWk") & "")
                 End If
                 If MyReader.Read Then
-                    ' a_a is the strength of the lowest card number and a_b, below, of the
+                    ' lowStrength is the strength of the lowest card number and highStrength, below, of the
                     ' highest; the larger decides which card answers.
-                    a_a = MyReader("Stnth")
+                    lowStrength = MyReader("Stnth")
 
                     vlu = MyReader("CardNo")
                     Me.c = MyReader("CardNo")
@@ -178,7 +178,7 @@ Public Class FMnth
                     executereader("Select * from CardValueH where CardNo=" & execute_scalar("Select min(Str) from FvDyWk") & "")
                 End If
                 If MyReader.Read Then
-                    a_a = MyReader("Stnth")
+                    lowStrength = MyReader("Stnth")
 
                     vlu = MyReader("CardNo")
                     Me.c = MyReader("CardNo")
@@ -193,7 +193,7 @@ Public Class FMnth
                 End If
 
                 If MyReader.Read Then
-                    a_b = MyReader("Stnth")
+                    highStrength = MyReader("Stnth")
 
                     vlu1 = MyReader("CardNo")
                     Me.c1 = MyReader("CardNo")
@@ -207,7 +207,7 @@ Public Class FMnth
                 End If
 
                 If MyReader.Read Then
-                    a_b = MyReader("Stnth")
+                    highStrength = MyReader("Stnth")
 
                     vlu1 = MyReader("CardNo")
                     Me.c1 = MyReader("CardNo")
@@ -215,7 +215,7 @@ Public Class FMnth
                 End If
             End If
 
-            If a_a > a_b Then
+            If lowStrength > highStrength Then
 
                 ' A card number that is a multiple of 13 is replaced by the one just below it, for
                 ' picture and text alike. Example: vlu = 26 shows card 25 and its F_M text.
@@ -248,7 +248,7 @@ Public Class FMnth
 
                     End If
                 End If
-            ElseIf a_a = a_b Then
+            ElseIf lowStrength = highStrength Then
                 If vlu < 27 Then
                     ' These three pairs show only the lower card even on a tie.
                     If vlu = 13 And vlu1 = 52 Or vlu = 25 And vlu1 = 38 Or vlu = 26 And vlu1 = 39 Then
@@ -346,19 +346,19 @@ Public Class FMnth
                 End If
             End If
 
-            Dim int As Integer = execute_scalar("Select count(Id) from Prnt")
-            If int < 1 Then
+            Dim rowCount As Integer = execute_scalar("Select count(Id) from Prnt")
+            If rowCount < 1 Then
                 ' Single quotes are doubled so text containing an apostrophe stays inside its SQL
                 ' literal.
                 executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Qsn.Text.Replace("'", "''") & "','" & Mdi.Label10.Text.Replace("'", "''") & "','" & RichTextBox1.Text.Replace("'", "''") & "','" & Mdi.Nme.Text.Replace("'", "''") & "','" & Mdi.Mbl.Text.Replace("'", "''") & "','" & 1 & "')")
             Else
                 ' Max(Id) is read before the delete, so a replaced row's Id still counts: with Ids
                 ' 1 to 3 and this question at 3, the new row gets 4.
-                Dim a77 As Integer = execute_scalar("Select max(Id) from Prnt")
+                Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
                 ' Keeps one row per question text; an earlier answer to the same question is
                 ' replaced.
                 executenonquery("Delete * from Prnt where Qsn='" & Qsn.Text.Replace("'", "''") & "'")
-                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Qsn.Text.Replace("'", "''") & "','" & Mdi.Label10.Text.Replace("'", "''") & "','" & RichTextBox1.Text.Replace("'", "''") & "','" & Mdi.Nme.Text.Replace("'", "''") & "','" & Mdi.Mbl.Text.Replace("'", "''") & "','" & a77 + 1 & "')")
+                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Qsn.Text.Replace("'", "''") & "','" & Mdi.Label10.Text.Replace("'", "''") & "','" & RichTextBox1.Text.Replace("'", "''") & "','" & Mdi.Nme.Text.Replace("'", "''") & "','" & Mdi.Mbl.Text.Replace("'", "''") & "','" & maxId + 1 & "')")
 
             End If
 

@@ -578,13 +578,13 @@ Partial Public Class FNum
                 ' it to a new, higher Id rather than reusing its old one. Example: with Ids 1, 2
                 ' and 3 and the repeated question in row 2, rows 1 and 3 remain and the new row is
                 ' added as 4.
-                Dim Mx1 As Integer = execute_scalar("Select max(Id) from Prnt")
+                Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
 
                 ' Removes any earlier answer to this exact question text, so each question keeps
                 ' one row.
                 executenonquery("Delete * from Prnt where Qsn='" & Replace(Qsn.Text, "'", "''") & "'")
 
-                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & Mx1 + 1 & "')")
+                executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & maxId + 1 & "')")
             End If
             ' Moves the caret to the end of the answer text.
             RichTextBox1.Select(RichTextBox1.Text.Length, RichTextBox1.Text.Length)

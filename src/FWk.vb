@@ -89,8 +89,8 @@ Public Class FWk
         Try
             Dim vlu As Integer = 0
             Dim vlu1 As Integer = 0
-            Dim a_a As Integer = 0
-            Dim a_b As Integer = 0
+            Dim lowStrength As Integer = 0
+            Dim highStrength As Integer = 0
 
             executenonquery("Delete * from Crd2")
             executenonquery("Insert into Crd2 select * from Cards")
@@ -99,18 +99,18 @@ Public Class FWk
 
             executereader("Select * from " & CardTable() & " where CardNo=?", execute_scalar("Select min(Str) from FvDyWk"))
             If MyReader.Read Then
-                a_a = MyReader("Stnth")
+                lowStrength = MyReader("Stnth")
                 vlu = MyReader("CardNo")
                 Me.c = vlu
             End If
             executereader("Select * from " & CardTable() & " where CardNo=?", execute_scalar("Select max(Str) from FvDyWk"))
             If MyReader.Read Then
-                a_b = MyReader("Stnth")
+                highStrength = MyReader("Stnth")
                 vlu1 = MyReader("CardNo")
                 Me.c1 = vlu1
             End If
 
-            If a_a = a_b Then
+            If lowStrength = highStrength Then
                 ' On a tie the screen alternates between cards c and c1 and the text joins both
                 ' meanings. The direct call shows a card at once instead of waiting for the first
                 ' tick.
@@ -122,7 +122,7 @@ Public Class FWk
                     RichTextBox1.Text = WeekText(vlu) & " vkSj " & WeekText(vlu1)
                 End If
             Else
-                If a_b > a_a Then vlu = vlu1
+                If highStrength > lowStrength Then vlu = vlu1
                 ' A card number that is a multiple of 13 is replaced by the one just below it, for
                 ' picture and text alike: 26 shows card 25 and its text.
                 If vlu Mod 13 = 0 Then vlu = vlu - 1
@@ -133,9 +133,9 @@ Public Class FWk
 
             ' Max(Id) is read before the delete, so a replaced row's Id still counts; an empty
             ' Prnt gives Id 1. Keeps one row per question text.
-            Dim a77 As Integer = execute_scalar("Select max(Id) from Prnt")
+            Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
             executenonquery("Delete * from Prnt where Qsn=?", Qsn.Text)
-            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, a77 + 1)
+            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, maxId + 1)
 
             ' Puts the caret after the last character.
             RichTextBox1.Select(RichTextBox1.Text.Length, RichTextBox1.Text.Length)

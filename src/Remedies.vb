@@ -76,7 +76,7 @@ Public Class Remedies
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
-            Dim Value As Integer
+            Dim rowCount As Integer
             ' The first question reads Cards row 29 and later ones read row 8, but only while cnf
             ' is still 0. Once cnf is set to 29, both branches read row 29.
             If Module1.qsnCountr < 1 Then
@@ -123,20 +123,20 @@ Public Class Remedies
                 End If
             End If
             ' Prnt holds the saved answers for printing.
-            Value = execute_scalar("Select count(Id) from Prnt")
-            If Value < 1 Then
+            rowCount = execute_scalar("Select count(Id) from Prnt")
+            If rowCount < 1 Then
                 ' Doubling each single quote keeps the text from ending the SQL string literal
                 ' early.
                 Call executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & 1 & "')")
             Else
-                ' n is read before the delete. The new Id therefore follows the old maximum even
+                ' maxId is read before the delete. The new Id therefore follows the old maximum even
                 ' when the row holding it is removed. For example, if the max is 3 and row 3 has
                 ' the same Qsn, row 3 is deleted and the new row gets Id 4.
-                Dim n As Integer = execute_scalar("Select max(Id) from Prnt")
+                Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
                 ' This removes any earlier answer to the same question, so that question is saved
                 ' only once.
                 Call executenonquery("Delete * from Prnt where Qsn='" & Replace(Qsn.Text, "'", "''") & "'")
-                Call executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & n + 1 & "')")
+                Call executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values('" & Replace(Qsn.Text, "'", "''") & "','" & Replace(Mdi.Label10.Text, "'", "''") & "','" & Replace(RichTextBox1.Text, "'", "''") & "','" & Replace(Mdi.Nme.Text, "'", "''") & "','" & Replace(Mdi.Mbl.Text, "'", "''") & "','" & maxId + 1 & "')")
             End If
 
 

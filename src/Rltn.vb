@@ -79,11 +79,11 @@ Public Class Rltn
                 End If
             End If
             RichTextBox1.Visible = True : Qsn.Visible = True : Label3.Visible = True : Label7.Visible = True
-            ' One print row per question: a repeated question replaces its row. Mxc is read before the
+            ' One print row per question: a repeated question replaces its row. maxId is read before the
             ' delete, and is 0 while Prnt is empty.
-            Dim Mxc As Integer = execute_scalar("Select max(Id) from Prnt")
+            Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
             executenonquery("Delete * from Prnt where Qsn=?", Qsn.Text)
-            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, Mxc + 1)
+            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, maxId + 1)
             qsnCountr += 1
             ' Unselected after each reading, so choosing the same relation again reads it again.
             ComboBox1.SelectedIndex = -1

@@ -87,9 +87,9 @@ ag:
             End If
             ' One Prnt row per question: a repeated question replaces its row, and the new Id
             ' follows the old maximum.
-            Dim Mxc As Integer = execute_scalar("Select max(Id) from Prnt")
+            Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
             executenonquery("Delete * from Prnt where Qsn=?", Qsn.Text)
-            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, Mxc + 1)
+            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, maxId + 1)
             RichTextBox1.Visible = True : Qsn.Visible = True : Label3.Visible = True : Label7.Visible = True
             qsnCountr += 1
         Catch ex As Exception

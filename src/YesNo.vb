@@ -108,9 +108,9 @@ ag:
                 executenonquery("Update QuesH set Stts1=? where Q1=?", True, ComboBox1.Text)
             End If
             ' One print row per question: a repeated question replaces its row and takes the next Id.
-            Dim Mxc As Integer = execute_scalar("Select max(Id) from Prnt")
+            Dim maxId As Integer = execute_scalar("Select max(Id) from Prnt")
             executenonquery("Delete * from Prnt where Qsn=?", Qsn.Text)
-            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, Mxc + 1)
+            executenonquery("Insert into Prnt(Qsn,L,Ans,Nme,Mbl,Id) values(?,?,?,?,?,?)", Qsn.Text, Mdi.Label10.Text, RichTextBox1.Text, Mdi.Nme.Text, Mdi.Mbl.Text, maxId + 1)
             qsnCountr += 1
             RichTextBox1.Visible = True : Qsn.Visible = True : Label3.Visible = True : Label7.Visible = True
         Catch ex As Exception
